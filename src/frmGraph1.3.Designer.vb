@@ -1,0 +1,4 @@
+Partial Class frmGraph1
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmHensyu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents h20 As System.Windows.Forms.TextBox
+    Friend WithEvents h21 As System.Windows.Forms.TextBox
+    Friend WithEvents h22 As System.Windows.Forms.TextBox
+    Friend WithEvents h23 As System.Windows.Forms.TextBox
+    Friend WithEvents h24 As System.Windows.Forms.TextBox
+    Friend WithEvents h25 As System.Windows.Forms.TextBox
+    Friend WithEvents h26 As System.Windows.Forms.TextBox
+    Friend WithEvents h27 As System.Windows.Forms.TextBox
+    Friend WithEvents course3 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox81 As System.Windows.Forms.TextBox
+    Friend WithEvents hol19 As System.Windows.Forms.TextBox
+    Friend WithEvents yard19 As System.Windows.Forms.TextBox
+    Friend WithEvents par19 As System.Windows.Forms.TextBox
+    Friend WithEvents sco19 As System.Windows.Forms.TextBox
+    Friend WithEvents put19 As System.Windows.Forms.TextBox
+    Friend WithEvents hol20 As System.Windows.Forms.TextBox
+    Friend WithEvents yard20 As System.Windows.Forms.TextBox
+    Friend WithEvents par20 As System.Windows.Forms.TextBox
+    Friend WithEvents sco20 As System.Windows.Forms.TextBox
+    Friend WithEvents put20 As System.Windows.Forms.TextBox
+    Friend WithEvents hol21 As System.Windows.Forms.TextBox
+    Friend WithEvents yard21 As System.Windows.Forms.TextBox
+    Friend WithEvents par21 As System.Windows.Forms.TextBox
+    Friend WithEvents sco21 As System.Windows.Forms.TextBox
+    Friend WithEvents put21 As System.Windows.Forms.TextBox
+    Friend WithEvents hol22 As System.Windows.Forms.TextBox
+    Friend WithEvents yard22 As System.Windows.Forms.TextBox
+    Friend WithEvents par22 As System.Windows.Forms.TextBox
+    Friend WithEvents sco22 As System.Windows.Forms.TextBox
+    Friend WithEvents put22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents memo19 As System.Windows.Forms.TextBox
+    Friend WithEvents memo20 As System.Windows.Forms.TextBox
+    Friend WithEvents memo21 As System.Windows.Forms.TextBox
+    Friend WithEvents memo22 As System.Windows.Forms.TextBox
+    Friend WithEvents hol23 As System.Windows.Forms.TextBox
+    Friend WithEvents yard23 As System.Windows.Forms.TextBox
+    Friend WithEvents par23 As System.Windows.Forms.TextBox
+    Friend WithEvents sco23 As System.Windows.Forms.TextBox
+    Friend WithEvents put23 As System.Windows.Forms.TextBox
+    Friend WithEvents memo23 As System.Windows.Forms.TextBox
+    Friend WithEvents hol24 As System.Windows.Forms.TextBox
+    Friend WithEvents yard24 As System.Windows.Forms.TextBox
+    Friend WithEvents par24 As System.Windows.Forms.TextBox
+    Friend WithEvents sco24 As System.Windows.Forms.TextBox
+    Friend WithEvents put24 As System.Windows.Forms.TextBox
+    Friend WithEvents memo24 As System.Windows.Forms.TextBox
+    Friend WithEvents hol25 As System.Windows.Forms.TextBox
+End Class

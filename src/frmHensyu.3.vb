@@ -1,0 +1,4 @@
+Partial Public Class frmHensyu
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmTuika
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents hol16 As System.Windows.Forms.TextBox
+    Friend WithEvents memo2 As System.Windows.Forms.TextBox
+    Friend WithEvents memo15 As System.Windows.Forms.TextBox
+    Friend WithEvents memo3 As System.Windows.Forms.TextBox
+    Friend WithEvents put15 As System.Windows.Forms.TextBox
+    Friend WithEvents memo4 As System.Windows.Forms.TextBox
+    Friend WithEvents sco15 As System.Windows.Forms.TextBox
+    Friend WithEvents hol5 As System.Windows.Forms.TextBox
+    Friend WithEvents par15 As System.Windows.Forms.TextBox
+    Friend WithEvents yard5 As System.Windows.Forms.TextBox
+    Friend WithEvents yard15 As System.Windows.Forms.TextBox
+    Friend WithEvents par5 As System.Windows.Forms.TextBox
+    Friend WithEvents hol15 As System.Windows.Forms.TextBox
+    Friend WithEvents sco5 As System.Windows.Forms.TextBox
+    Friend WithEvents memo14 As System.Windows.Forms.TextBox
+    Friend WithEvents put5 As System.Windows.Forms.TextBox
+    Friend WithEvents put14 As System.Windows.Forms.TextBox
+    Friend WithEvents memo5 As System.Windows.Forms.TextBox
+    Friend WithEvents sco14 As System.Windows.Forms.TextBox
+    Friend WithEvents hol6 As System.Windows.Forms.TextBox
+    Friend WithEvents par14 As System.Windows.Forms.TextBox
+    Friend WithEvents yard6 As System.Windows.Forms.TextBox
+    Friend WithEvents yard14 As System.Windows.Forms.TextBox
+    Friend WithEvents par6 As System.Windows.Forms.TextBox
+    Friend WithEvents hol14 As System.Windows.Forms.TextBox
+    Friend WithEvents sco6 As System.Windows.Forms.TextBox
+    Friend WithEvents memo13 As System.Windows.Forms.TextBox
+    Friend WithEvents put6 As System.Windows.Forms.TextBox
+    Friend WithEvents memo12 As System.Windows.Forms.TextBox
+    Friend WithEvents memo6 As System.Windows.Forms.TextBox
+    Friend WithEvents memo11 As System.Windows.Forms.TextBox
+    Friend WithEvents hol7 As System.Windows.Forms.TextBox
+    Friend WithEvents memo10 As System.Windows.Forms.TextBox
+    Friend WithEvents yard7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents par7 As System.Windows.Forms.TextBox
+    Friend WithEvents put13 As System.Windows.Forms.TextBox
+    Friend WithEvents sco7 As System.Windows.Forms.TextBox
+    Friend WithEvents sco13 As System.Windows.Forms.TextBox
+    Friend WithEvents put7 As System.Windows.Forms.TextBox
+    Friend WithEvents par13 As System.Windows.Forms.TextBox
+    Friend WithEvents memo7 As System.Windows.Forms.TextBox
+    Friend WithEvents yard13 As System.Windows.Forms.TextBox
+    Friend WithEvents hol8 As System.Windows.Forms.TextBox
+    Friend WithEvents hol13 As System.Windows.Forms.TextBox
+    Friend WithEvents yard8 As System.Windows.Forms.TextBox
+    Friend WithEvents put12 As System.Windows.Forms.TextBox
+    Friend WithEvents par8 As System.Windows.Forms.TextBox
+    Friend WithEvents sco12 As System.Windows.Forms.TextBox
+    Friend WithEvents sco8 As System.Windows.Forms.TextBox
+    Friend WithEvents par12 As System.Windows.Forms.TextBox
+End Class
