@@ -413,4 +413,70 @@ Partial Public Class frmCsjoho
         Call gokei()
     End Sub
 
+    ''' <summary>
+    ''' Blanks what Coursen1 fills: p1-p9, h1-h9, yy1-yy5, y1-y45 and g1-g6.
+    ''' </summary>
+    Private Sub Clear1()
+        Kuran("p", 1, 9) : Kuran("h", 1, 9) : Kuran("yy", 1, 5) : Kuran("y", 1, 45) : Kuran("g", 1, 6)
+    End Sub
+
+    ''' <summary>
+    ''' Blanks what Coursen2 fills: p10-p18, h10-h18, yy6-yy10, ya1-ya45 and g7-g12.
+    ''' </summary>
+    Private Sub Clear2()
+        Kuran("p", 10, 18) : Kuran("h", 10, 18) : Kuran("yy", 6, 10) : Kuran("ya", 1, 45) : Kuran("g", 7, 12)
+    End Sub
+
+    Private Sub Kuran(ByVal mei As String, ByVal s As Integer, ByVal t As Integer)
+        Dim i As Integer
+        For i = s To t
+            Me.Controls(mei & i).Text = ""
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' Fills the 総合計 column from both halves: gy1 is the par, gy2 to gy6 the yardage rows.
+    ''' </summary>
+    Private Sub gokei()
+        Dim k As Integer
+        For k = 1 To 6
+            If ss(k) + ss(k + 6) = 0 Then
+                Me.Controls("gy" & k).Text = ""
+            ElseIf k = 1 Then
+                gy1.Text = CStr(ss(1) + ss(7))
+            Else
+                Me.Controls("gy" & k).Text = Format(ss(k) + ss(k + 6), "###,###")
+            End If
+        Next k
+    End Sub
+
+    ''' <summary>
+    ''' Draws one bar per hole of the first tee set's yardage of each chosen half.
+    ''' </summary>
+    Private Sub save()
+        Hanbo(pbHalf1, lbCourse1.Text)
+        Hanbo(pbHalf2, lbCourse2.Text)
+    End Sub
+
+    Private Sub Hanbo(ByVal pb As PictureBox, ByVal half As String)
+        Dim Gr As System.Drawing.Graphics
+        Dim i, k, yd As Integer
+        With pb
+            .Image = New Bitmap(.Size.Width, .Size.Height)
+            Gr = Graphics.FromImage(.Image)
+        End With
+        For i = 1 To clubct
+            If half <> "" And ccData(i, 1, 0) = lbClub.Text And ccData(i, 1, 1) = half Then
+                For k = 1 To 9
+                    ' Hole k's column starts at x = 440 + 44 (k - 1) on the form, the box at 303;
+                    ' 4 yards make a pixel.
+                    yd = Val(ccData(i, k, 2)) \ 4
+                    Gr.FillRectangle(Brushes.SteelBlue, 145 + 44 * (k - 1), pb.Height - yd, 28, yd)
+                Next k
+                Exit For
+            End If
+        Next i
+        Gr.Dispose()
+    End Sub
+
 End Class

@@ -78,7 +78,7 @@ Module modCommon
         clubFile = myDocumentDir & "GolfScore\" & "ClubData.txt"
         If System.IO.File.Exists(clubFile) Then
             '区切り文字（文字コード44はコンマ）
-            sdelim = Chr(44)
+            sdelim = {Chr(44)}
             'Shift JISで読み込む
             fileReader = New System.IO.StreamReader(clubFile, System.Text.Encoding.GetEncoding("shift_JIS"))
             'データの端まで繰り返す
@@ -112,7 +112,7 @@ Module modCommon
             System.Windows.Forms.MessageBox.Show(
                   "ゴルフ場のデータファイルがありませんので作成します。")
             System.IO.Directory.CreateDirectory(
-                      myDocumentDir & "\GolfScore")
+                      myDocumentDir & "GolfScore")
             Dim fileWriter As New System.IO.StreamWriter(
                       clubFile, False,
                       System.Text.Encoding.GetEncoding("Shift_JIS"))
@@ -125,7 +125,7 @@ Module modCommon
         playFile = myDocumentDir & "GolfScore\" & "PlayData.txt"
         If System.IO.File.Exists(playFile) Then
             '区切り文字（文字コード44はコンマ）
-            sdelim2 = Chr(44)
+            sdelim2 = {Chr(44)}
             'Shift JISで読み込む
             fileReader = New System.IO.StreamReader(playFile, System.Text.Encoding.GetEncoding("shift_JIS"))
             'データの端まで繰り返す
@@ -171,7 +171,7 @@ Module modCommon
         dohanFile = myDocumentDir & "GolfScore\" & "DohanData.txt"
         If System.IO.File.Exists(dohanFile) Then
             '区切り文字（文字コード44はコンマ）
-            sdelim4 = Chr(44)
+            sdelim4 = {Chr(44)}
             'Shift JISで読み込む
             fileReader = New System.IO.StreamReader(dohanFile, System.Text.Encoding.GetEncoding("shift_JIS"))
             'データの端まで繰り返す
@@ -268,9 +268,8 @@ Module modCommon
         'StreamWriterを閉じる
         fileWriter2.Close()
 
-        ' Windows ignores case in file names, so this is the same DohanData.txt that FileRead
-        ' opens.
-        dohanFile = myDocumentDir & "GolfScore\" & "dohanData.txt"
+        ' The same DohanData.txt that FileRead opens.
+        dohanFile = myDocumentDir & "GolfScore\" & "DohanData.txt"
         Dim fileWriter4 As New System.IO.StreamWriter(
         dohanFile, False,
         System.Text.Encoding.GetEncoding("Shift_JIS"))
@@ -315,7 +314,7 @@ Module modCommon
         setFile = myDocumentDir & "GolfScore\" & "SetteiData.txt"
         If System.IO.File.Exists(setFile) Then
             '区切り文字（文字コード44はコンマ）
-            sdelim = Chr(44)
+            sdelim = {Chr(44)}
             'Shift JISで読み込む
             fileReader = New System.IO.StreamReader(setFile, System.Text.Encoding.GetEncoding("shift_JIS"))
 
