@@ -1,0 +1,20 @@
+#!/bin/bash
+# Builds GolfScore and its tests, then runs them under Mono (in Xvfb when no display is set).
+# The tests lay their sample data into the program's data folder, /GolfScore.
+set -e
+cd "$(dirname "$0")"
+dotnet build tests/GolfScore.Tests/GolfScore.Tests.vbproj -v q -nologo
+export MONO_IOMAP=all LANG=ja_JP.UTF-8 FONTCONFIG_FILE="$PWD/fonts.conf"
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+out=tests/GolfScore.Tests/bin/Debug/net48
+x=""; [ -n "$DISPLAY" ] || x="xvfb-run -a -s '-screen 0 1280x1024x24'"
+set +e
+eval $x mono "$runner" "$out/GolfScore.Tests.dll" -parallel none -noappdomain -xml "$out/results.xml" "$@"
+rc=$?
+python3 - "$out/results.xml" <<'PY'
+import sys, xml.etree.ElementTree as E
+a = E.parse(sys.argv[1]).getroot().find("assembly")
+t, f, s = (int(a.get(k)) for k in ("total", "failed", "skipped"))
+print(f"tests: {t - f - s} passed, {f + int(a.get('errors'))} failed, {s} skipped")
+PY
+exit $rc

@@ -1,0 +1,88 @@
+Imports System.IO
+Imports System.Text
+
+''' <summary>
+''' Test helpers: lays a sample data set into the program's data folder as a fresh start finds
+''' it, and answers the modal dialogs (message boxes, file dialogs) that a job opens.
+''' </summary>
+Module Junbi
+    Public ReadOnly Property F As GolfScore.My.MyProject.MyForms
+        Get
+            Return GolfScore.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The folder FileRead reads: ProgramFiles joined with "GolfScore".</summary>
+    Public Function DataDir() As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "/GolfScore/")
+    End Function
+
+    ''' <summary>
+    ''' Closes what an earlier test left open, empties the shared data as a new process has it, and
+    ''' copies data/<paramref name="folder"/> (UTF-8) into the data folder in Shift_JIS.
+    ''' </summary>
+    Public Sub Data(ByVal folder As String)
+        For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            fm.Dispose()
+        Next
+        Mati.Clear()
+        Mita.Clear()
+        Array.Clear(ccData, 0, ccData.Length)
+        Array.Clear(ppData, 0, ppData.Length)
+        Array.Clear(dData, 0, dData.Length)
+        Array.Clear(allRitu, 0, allRitu.Length)
+        allscore = 0 : allput = 0 : wossco = 0 : wosput = 0
+        save = False
+        Directory.CreateDirectory(DataDir())
+        For Each fn As String In Directory.GetFiles(Sample(folder))
+            File.WriteAllText(DataDir() & Path.GetFileName(fn), File.ReadAllText(fn, Encoding.UTF8), Encoding.GetEncoding("shift_jis"))
+        Next
+    End Sub
+
+    ''' <summary>A path under the tests' data folder.</summary>
+    Public Function Sample(ByVal name As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(Junbi).Assembly.Location), "data", name)
+    End Function
+
+    ''' <summary>Reads a data file back as text.</summary>
+    Public Function Yomu(ByVal name As String) As String
+        Return File.ReadAllText(DataDir() & name, Encoding.GetEncoding("shift_jis"))
+    End Function
+
+    ''' <summary>What each answered dialog showed (a message box's text, else its title).</summary>
+    Public Mita As New List(Of String)
+    Private Mati As New Queue(Of Action(Of Form))
+    Private WithEvents Tokei As Timer
+
+    ''' <summary>
+    ''' Queues answers for the next modal dialogs, one each, in order: a message box is closed
+    ''' with the given result.
+    ''' </summary>
+    Public Sub Kotae(ByVal ParamArray results As DialogResult())
+        For Each r As DialogResult In results
+            Dim kekka As DialogResult = r
+            Sousa(Sub(fm) fm.DialogResult = kekka)
+        Next
+    End Sub
+
+    ''' <summary>Queues an action to run on the next modal dialog that opens.</summary>
+    Public Sub Sousa(ByVal action As Action(Of Form))
+        Mati.Enqueue(action)
+        If Tokei Is Nothing Then
+            Tokei = New Timer With {.Interval = 50}
+        End If
+        Tokei.Start()
+    End Sub
+
+    Private Sub Tokei_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tokei.Tick
+        For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If fm.Modal AndAlso fm.Visible AndAlso Mati.Count > 0 AndAlso fm.Tag IsNot "answered" Then
+                fm.Tag = "answered"
+                Dim text = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Mita.Add(If(text Is Nothing, fm.Text, CStr(text.GetValue(fm))))
+                Mati.Dequeue()(fm)
+            End If
+        Next
+        If Mati.Count = 0 Then Tokei.Stop()
+    End Sub
+End Module
