@@ -135,6 +135,9 @@ Public Class frmDohan
             End If
         Next
 
+        save = True
+        frmMain.tsbSave.Enabled = True
+        frmMain.popupSave.Enabled = True
         ListName()
         ListRound()
 
@@ -156,6 +159,9 @@ Public Class frmDohan
             dData(dohan_No(K), 8) = dgvGohan(6, K - 1).Value
         Next
 
+        save = True
+        frmMain.tsbSave.Enabled = True
+        frmMain.popupSave.Enabled = True
         ListName()
         ListRound()
 

@@ -289,7 +289,7 @@ Partial Public Class frmHensyu
         Next i
 
     End Sub
-    Private Sub course3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub course3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles course3.SelectedIndexChanged
         For i As Integer = 1 To clubct
             ' This is the same lookup for the third nine, filling holes 19 to 27 and storing the
             ' name in pData(3, 2).
@@ -345,6 +345,8 @@ Partial Public Class frmHensyu
         '名前、ハンデをもとにデータ登録
         bessco = 200
         besput = 100
+        wossco = 0
+        wosput = 0
         allscore = 0
         allput = 0
         For a As Integer = 1 To 4

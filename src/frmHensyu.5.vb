@@ -31,8 +31,8 @@ Partial Public Class frmHensyu
 
     Private Sub dgvDohan_Keyup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvDohan.KeyUp
 
-        ' Only rows 0 to dohanNo(0)-1 are recomputed; zero skips the loop.
-        For i As Integer = 1 To dohanNo(0) Step 1
+        ' Every row is recomputed: the dohanNo(0) loaded ones and the dsu added in this session.
+        For i As Integer = 1 To dohanNo(0) + dsu Step 1
 
             dgvDohan(4, (i - 1)).Value = Val(dgvDohan(1, (i - 1)).Value) + Val(dgvDohan(2, (i - 1)).Value) + Val(dgvDohan(3, (i - 1)).Value)
 

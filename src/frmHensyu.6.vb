@@ -101,7 +101,7 @@ Partial Class frmHensyu
 
         ' Round-level fields are in column 1 of pData, rows 2 to 10. Row 1 of that column is not
         ' read here.
-        p_day.Text = pData(2, 1)
+        p_day.Value = CDate(pData(2, 1))
         txtMemo.Text = pData(3, 1)
         cboClub.Text = pData(4, 1)
         cboTee.Text = pData(5, 1)

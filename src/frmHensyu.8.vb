@@ -21,11 +21,14 @@ Partial Public Class frmHensyu
         rsl = MessageBox.Show(dgvDohan.Item(0, Yrow - 1).Value & msg, title, btn, MessageBoxIcon.Exclamation)
         ' On No, the grid and the arrays are left unchanged.
         If rsl = DialogResult.Yes Then
-            ' Docl fills from index 1, so DoClesu also counts the partners removed so far.
-            DoClesu = DoClesu + 1
-            Docl(DoClesu) = dohanNo(Yrow)           '削除行の記録
+            ' Docl fills from index 1, so DoClesu also counts the partners removed so far. Rows
+            ' after the dohanNo(0) loaded ones are the dsu added in this session and have no record.
+            If Yrow <= dohanNo(0) Then
+                DoClesu = DoClesu + 1
+                Docl(DoClesu) = dohanNo(Yrow)           '削除行の記録
+            End If
             '削除の場合 i は行カウント j は列カウント l はi値変数
-            For i = 1 To dohanNo(0) '同伴者人数と行数は1違う(現在行配列)
+            For i = 1 To dohanNo(0) + dsu '同伴者人数と行数は1違う(現在行配列)
                 iDohanDel(i, 0) = dgvDohan.Item(0, i - 1).Value
                 iDohanDel(i, 1) = dgvDohan.Item(1, i - 1).Value
                 iDohanDel(i, 2) = dgvDohan.Item(2, i - 1).Value
@@ -34,13 +37,17 @@ Partial Public Class frmHensyu
             Next i
             ' Each slot after the deleted one moves up by one. The last slot keeps a copy, which
             ' the reduced count then leaves out.
-            For i = Yrow To dohanNo(0) - 1      'データ後への+1
+            For i = Yrow To dohanNo(0) + dsu - 1      'データ後への+1
                 For k = 0 To 4
                     dohanNo(i) = dohanNo(i + 1)
                     iDohanDel(i, k) = iDohanDel(i + 1, k)
                 Next
             Next i
-            dohanNo(0) = dohanNo(0) - 1         '行数再設定
+            If Yrow <= dohanNo(0) Then
+                dohanNo(0) = dohanNo(0) - 1         '行数再設定
+            Else
+                dsu = dsu - 1
+            End If
             ' The grid is emptied and refilled from the shifted arrays rather than having one row
             ' removed.
             dgvDohan.Rows.Clear()               '一旦クリア後
@@ -48,7 +55,7 @@ Partial Public Class frmHensyu
             '----------------------------------------------------------------------
             'i = 同伴者人数カウント rw = 行数カウント rc = 列カウント ic = i値変数
             '----------------------------------------------------------------------
-            For i = 1 To dohanNo(0) '同伴者人数と行数は1違う
+            For i = 1 To dohanNo(0) + dsu '同伴者人数と行数は1違う
                 rw = dgvDohan.Rows.Add
                 dgvDohan(0, rw).Value = iDohanDel(i, 0)     '名前
                 dgvDohan(1, rw).Value = iDohanDel(i, 1)

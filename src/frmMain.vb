@@ -16,6 +16,8 @@ Public Class frmMain
         ' These are set before any display routine runs. The import path sets the same values
         ' again before it redisplays.
         besput = 100
+        wossco = 0
+        wosput = 0
 
         'タイトル表示
         Me.Text = Dai
@@ -266,7 +268,7 @@ Public Class frmMain
 
     '   '   '   'スコア編集　　⇒　追加データ編集'   ‘   ‘
     Private Sub popupScoreEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles popupScoreEdit.Click
-        frmHensyu.Show()
+        tuikahen()
     End Sub
 
     '   '   '   '同伴者追加編集　　　'   '   '

@@ -136,6 +136,11 @@ Partial Public Class frmTuika
 		pData(7, 1) = cboWeather.Text
 		pData(8, 1) = cboWind.Text
 		pData(9, 1) = txtRate.Text
+		If cbOb.Checked = True Then
+			pData(10, 1) = "on"
+		Else
+			pData(10, 1) = ""
+		End If
 		
 		' pData uses row 1-27 as the hole number across all three nines. Column 3 holds scores, 4
 		' putts, 5 memos and 6 penalties. Course names use column 2, rows 1-3, one per nine.

@@ -613,10 +613,24 @@ Module modCalc
 
         Call pSort()
         frmMain.tsbSave.Enabled = True
+        frmMain.popupSave.Enabled = True
         save = True
 
+        ' The summary is rebuilt from the rounds left, as frmHensyu's 登録 does.
+        bessco = 200
+        besput = 100
+        wossco = 0
+        wosput = 0
+        allscore = 0
+        allput = 0
+        For a1 = 1 To 4
+            allRitu(a1) = 0
+        Next a1
         frmMain.DataGridView1.Rows.Clear()
         Call MainHyoji()
+        If playct <> 0 Then
+            Call totalHyoji()
+        End If
 
     End Sub
     Sub KeyKensaku()

@@ -85,4 +85,24 @@ Module Junbi
         Next
         If Mati.Count = 0 Then Tokei.Stop()
     End Sub
+
+    ''' <summary>Sets the text of the controls prefix1, prefix2, ... of a form, in order.</summary>
+    Public Sub Kakikomu(ByVal fm As Form, ByVal prefix As String, ByVal ParamArray values As Object())
+        For i As Integer = 0 To values.Length - 1
+            fm.Controls.Find(prefix & (i + 1), True)(0).Text = CStr(values(i))
+        Next
+    End Sub
+
+    ''' <summary>Selects the main list's row whose id is <paramref name="id"/>.</summary>
+    Public Sub Erabu(ByVal id As Integer)
+        Dim g = F.frmMain.DataGridView1
+        For r As Integer = 0 To g.Rows.Count - 1
+            If CStr(g.Item(0, r).Value) = CStr(id) Then g.CurrentCell = g.Item(0, r)
+        Next
+    End Sub
+
+    ''' <summary>Raises a control's KeyUp as a key released in it would.</summary>
+    Public Sub KeyUp(ByVal c As Control)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.D1)})
+    End Sub
 End Module
