@@ -167,17 +167,14 @@ Public Class frmClub
         For j = 1 To clubct
             f = False
             If ccData(j, 1, 0) = club_mei(si(0) + 1) And ccData(j, 1, 1) = half_mei(si(1) + 1) Then
-                i = i + 1
-                If i = 1 Then
-                    tee_mei(1) = ccData(j, 2, 1)
-                Else
-                    For k As Integer = 1 To i
-                        If tee_mei(k) = ccData(j, 2, 1) Then
-                            f = True
-                        End If
-                    Next k
-                End If
+                ' i counts the tee names stored, so list item n stays tee_mei(n + 1).
+                For k As Integer = 1 To i
+                    If tee_mei(k) = ccData(j, 2, 1) Then
+                        f = True
+                    End If
+                Next k
                 If f = False Then
+                    i = i + 1
                     tee_mei(i) = ccData(j, 2, 1)
                     lboTee.Items.Add(ccData(j, 2, 1))
                 End If
@@ -381,6 +378,8 @@ Public Class frmClub
             cboTee.Text = ""
             cboGreen.Text = ""
             Call Clear()
+            ' The next 登録 adds a new course unless one is loaded again.
+            cosct = 0
             ' These flags mark unsaved changes in the main window. Every path that changes ccData
             ' or ppData sets them.
             frmMain.tsbSave.Enabled = True
@@ -693,6 +692,11 @@ Public Class frmClub
         cboTee.Text = ""
         cboHalf.Text = ""
         cboGreen.Text = ""
+        cosct = 0
+        Call Clear()
+        frmMain.tsbSave.Enabled = True
+        frmMain.popupSave.Enabled = True
+        save = True
     End Sub
 
     ''' <summary>
@@ -774,9 +778,9 @@ Public Class frmClub
                 ccData(i, 2, 1) = cboTee.Text
             End If
         Next i
-        ' Rounds are matched on the tee name alone.
+        ' Rounds are matched on the club and the tee name.
         For k As Integer = 1 To playct
-            If ppData(k, 5, 1) = tee_mei(si(2) + 1) Then
+            If ppData(k, 4, 1) = club_mei(si(0) + 1) And ppData(k, 5, 1) = tee_mei(si(2) + 1) Then
                 ppData(k, 5, 1) = cboTee.Text
             End If
         Next k
@@ -794,9 +798,9 @@ Public Class frmClub
                 ccData(i, 3, 1) = cboGreen.Text
             End If
         Next i
-        ' Rounds are matched on the green name alone.
+        ' Rounds are matched on the club and the green name.
         For k As Integer = 1 To playct
-            If ppData(k, 6, 1) = green_mei(si(3) + 1) Then
+            If ppData(k, 4, 1) = club_mei(si(0) + 1) And ppData(k, 6, 1) = green_mei(si(3) + 1) Then
                 ppData(k, 6, 1) = cboGreen.Text
             End If
         Next k
@@ -884,20 +888,17 @@ Public Class frmClub
         For j = 1 To clubct
             f = False
             If ccData(j, 1, 0) = club_mei(si(0) + 1) Then
-                i = i + 1
-                If i = 1 Then
-                    half_mei(1) = ccData(j, 1, 1)
-                Else
-                    For k = 1 To i
-                        If half_mei(k) = ccData(j, 1, 1) Then
-                            f = True
-                        End If
-                    Next k
-                End If
+                ' As for the tees below, i counts only the names stored.
+                For k = 1 To i
+                    If half_mei(k) = ccData(j, 1, 1) Then
+                        f = True
+                    End If
+                Next k
                 If f = False Then
                     ' Unlike lboClub_SelectedIndexChanged, this takes the rate from the first row
                     ' of each new half.
                     txtRate.Text = ccData(j, 2, 0)
+                    i = i + 1
                     half_mei(i) = ccData(j, 1, 1)
                     lboHalf.Items.Add(ccData(j, 1, 1))
                 End If
@@ -910,17 +911,13 @@ Public Class frmClub
         For j = 1 To clubct
             ff = False
             If ccData(j, 1, 0) = club_mei(si(0) + 1) And ccData(j, 1, 1) = half_mei(si(1) + 1) Then
-                i = i + 1
-                If i = 1 Then
-                    tee_mei(1) = ccData(j, 2, 1)
-                Else
-                    For k = 1 To i
-                        If tee_mei(k) = ccData(j, 2, 1) Then
-                            ff = True
-                        End If
-                    Next k
-                End If
+                For k = 1 To i
+                    If tee_mei(k) = ccData(j, 2, 1) Then
+                        ff = True
+                    End If
+                Next k
                 If ff = False Then
+                    i = i + 1
                     tee_mei(i) = ccData(j, 2, 1)
                     lboTee.Items.Add(ccData(j, 2, 1))
                 End If
@@ -939,8 +936,10 @@ Public Class frmClub
         Next j
         ' Selection is restored from club down to green, so each parent is selected before its
         ' child. Setting an index raises the matching SelectedIndexChanged handler, which reloads
-        ' the grid.
+        ' the grid. The club handler resets si(1) to si(3), so the wanted values are kept across it.
+        Dim wanted() As Integer = CType(si.Clone(), Integer())
         lboClub.SelectedIndex = si(0)
+        si = wanted
         lboHalf.SelectedIndex = si(1)
         lboTee.SelectedIndex = si(2)
         lboGreen.SelectedIndex = si(3)

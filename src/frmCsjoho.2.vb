@@ -94,17 +94,14 @@ Partial Public Class frmCsjoho
         For i = 1 To clubct
             ft = False
             If ccData(i, 1, 0) = lbClub.Text Then
-                j = j + 1
-                If j = 1 Then
-                    half_mei(1) = ccData(i, 1, 1)
-                Else
-                    For k = 1 To j
-                        If half_mei(k) = ccData(i, 1, 1) Then
-                            ft = True
-                        End If
-                    Next k
-                End If
+                ' j counts the half names stored, so half_mei(2) is the second distinct half.
+                For k = 1 To j
+                    If half_mei(k) = ccData(i, 1, 1) Then
+                        ft = True
+                    End If
+                Next k
                 If ft = False Then
+                    j = j + 1
                     half_mei(j) = ccData(i, 1, 1)
                     ' Both lists get the same names, so either half can be picked from the club's
                     ' full set.
