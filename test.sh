@@ -5,8 +5,10 @@ set -e
 cd "$(dirname "$0")"
 dotnet build tests/GolfScore.Tests/GolfScore.Tests.vbproj -v q -nologo
 export MONO_IOMAP=all LANG=ja_JP.UTF-8 FONTCONFIG_FILE="$PWD/fonts.conf"
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=tests/GolfScore.Tests/bin/Debug/net48
+# The runner sits beside the program's files, as Application.StartupPath is where it finds its images.
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.* "$out/"
+runner="$out/xunit.console.exe"
 x=""; [ -n "$DISPLAY" ] || x="xvfb-run -a -s '-screen 0 1280x1024x24'"
 set +e
 eval $x mono "$runner" "$out/GolfScore.Tests.dll" -parallel none -noappdomain -xml "$out/results.xml" "$@"

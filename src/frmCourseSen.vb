@@ -5,6 +5,8 @@ Public Class frmCourseSen
         If dgvCsSen.CurrentCell Is Nothing Then Exit Sub
         crrentrow = dgvCsSen.CurrentCell.RowIndex   '選択された行
         csMei = dgvCsSen.Item(0, crrentrow).Value   'コース名を取得
+        ' An open chart is closed, so the new one loads for the course chosen now.
+        frmGraph2.Close()
         frmGraph2.Show()
     End Sub
 
@@ -112,6 +114,8 @@ Public Class frmCourseSen
         If dgvCsSen.CurrentCell Is Nothing Then Exit Sub
         crrentrow = dgvCsSen.CurrentCell.RowIndex   '選択された行
         csMei = dgvCsSen.Item(0, crrentrow).Value   'コース名を取得
+        ' An open chart is closed, so the new one loads for the course chosen now.
+        frmGraph2.Close()
         frmGraph2.Show()
     End Sub
 End Class

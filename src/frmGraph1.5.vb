@@ -169,10 +169,10 @@ Partial Public Class frmGraph1
         ' A single round has no neighbour to join, so it gets a short 4-pixel tick instead of
         ' segments.
         If tate = 1 Then
-            g.DrawLine(DrawPen4, 88, CType(180 - (ppu2(1) - minus) * tate3, Single), _
-            92, CType(180 - (ppu2(1) - minus) * tate3, Single))
-            g.DrawLine(DrawPen3, 88, CType(180 - (pu2(1) - minus) * tate3, Single), _
-            92, CType(180 - (pu2(1) - minus) * tate3, Single))
+            g.DrawLine(DrawPen4, 88, CType(150 - (ppu2(1) - minus) * tate3, Single), _
+            92, CType(150 - (ppu2(1) - minus) * tate3, Single))
+            g.DrawLine(DrawPen3, 88, CType(150 - (pu2(1) - minus) * tate3, Single), _
+            92, CType(150 - (pu2(1) - minus) * tate3, Single))
 
 
         Else

@@ -448,7 +448,7 @@ Partial Public Class frmGraph1
         If mb(1) > 0 Then
             txtHo1.Top = 365 - yy - mpointy(1)
         Else
-            txtHo1.Top = 140 - yy
+            txtHo1.Top = 365 - yy
         End If
         ' Left steps by 35 per hole (58, 93, ... 653) to follow the bars.
         txtHo1.Left = 58

@@ -5,7 +5,7 @@ Partial Public Class frmGraph1
     ''' Each call below fills its own part of the form; the score chart is drawn by Score, which the
     ''' paging buttons also call again.
     ''' </summary>
-    Private Sub frmGraph1_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmGraph1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         Me.Text = Dai & " - スコア分析"
 

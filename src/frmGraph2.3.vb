@@ -7,7 +7,7 @@ Partial Public Class frmGraph2
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub frmGraph2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmGraph2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ip1 As Integer, g As Graphics
         Dim j As Integer, img3 As Image, pst As String
@@ -76,8 +76,8 @@ Partial Public Class frmGraph2
             '激甘なら、プレートを表示
             pst = Application.StartupPath
             ' Adds the separator so the file name joins the folder path.
-            If pst.EndsWith("\") = False Then
-                pst = pst & "\"
+            If pst.EndsWith(IO.Path.DirectorySeparatorChar) = False Then
+                pst = pst & IO.Path.DirectorySeparatorChar
             End If
             img3 = Image.FromFile(pst & "mark16.gif")       'イメージの設定
             'イメージをPictureBox1に設定

@@ -215,9 +215,8 @@ Partial Public Class frmGraph2
                     sdc(6) += 1
                 End If
 
-                ' The last band counts only totals above sc(6); the legend below labels it from
-                ' sc(6)+1.
-                If sc(6) < s1(p) Then
+                ' The last band counts totals from sc(6) up; the legend below labels it from sc(6).
+                If sc(6) <= s1(p) Then
                     sdc(7) += 1
                 End If
 
@@ -285,13 +284,13 @@ Partial Public Class frmGraph2
         grfx.FillRectangle(brush16, 150, 115, 20, 10)
         grfx.FillRectangle(brush17, 150, 130, 20, 10)
 
-        grfx.DrawString("～" & sc(1).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 40)
-        grfx.DrawString(CStr(sc(1) + 1) & "～" & sc(2).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 55)
-        grfx.DrawString(CStr(sc(2) + 1) & "～" & sc(3).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 70)
-        grfx.DrawString(CStr(sc(3) + 1) & "～" & sc(4).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 85)
-        grfx.DrawString(CStr(sc(4) + 1) & "～" & sc(5).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 100)
-        grfx.DrawString(CStr(sc(5) + 1) & "～" & sc(6).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 115)
-        grfx.DrawString(CStr(sc(6) + 1) & "～".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 130)
+        grfx.DrawString("～" & CStr(sc(1) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 40)
+        grfx.DrawString(CStr(sc(1)) & "～" & CStr(sc(2) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 55)
+        grfx.DrawString(CStr(sc(2)) & "～" & CStr(sc(3) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 70)
+        grfx.DrawString(CStr(sc(3)) & "～" & CStr(sc(4) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 85)
+        grfx.DrawString(CStr(sc(4)) & "～" & CStr(sc(5) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 100)
+        grfx.DrawString(CStr(sc(5)) & "～" & CStr(sc(6) - 1), New Font("MS UI Gothic", 9), Brushes.Black, 170, 115)
+        grfx.DrawString(CStr(sc(6)) & "～", New Font("MS UI Gothic", 9), Brushes.Black, 170, 130)
 
         grfx.Dispose()
 

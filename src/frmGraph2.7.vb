@@ -261,12 +261,12 @@ Partial Public Class frmGraph2
         Dim aryPie(7) As Integer
         Dim totalpu As Integer
 
-        ' This loop takes every round up to playct with no csMei test, so the counts cover all
-        ' courses. Rows 1 to 27 with a blank column 4 are skipped. A value below 0 fits no bucket
-        ' and is left out of totalpu.
+        ' Like the counts above, only rounds at csMei are taken. Rows 1 to 27 with a blank column
+        ' 4 are skipped. A value below 0 fits no bucket and is left out of totalpu.
         For kaisu As Integer = 1 To playct
             p_id = kaisu
             syosai()
+            If csMei <> ppData(kaisu, 4, 1) Then Continue For
             For i As Integer = 1 To 27
                 If pData(i, 4) <> "" Then
                     If Val(pData(i, 4)) = 0 Then

@@ -608,9 +608,9 @@ Partial Public Class frmGraph2
             sin7.Text = p33(7, 3) - kijun1(7)
             sin8.Text = p33(8, 3) - kijun1(8)
             sin9.Text = p33(9, 3) - kijun1(9)
-            ' The over-kijun total subtracts a fixed 36, not the sum of kijun1: 45 strokes show as
-            ' 9.
-            sint1.Text = Val(p33(1, 3)) + Val(p33(2, 3)) + Val(p33(3, 3)) + Val(p33(4, 3)) + Val(p33(5, 3)) + Val(p33(6, 3)) + Val(p33(7, 3)) + Val(p33(8, 3)) + Val(p33(9, 3)) - 36
+            ' The over-kijun total subtracts the nine's par, the sum of kijun1: 45 strokes on a
+            ' par-36 nine show as 9.
+            sint1.Text = Val(p33(1, 3)) + Val(p33(2, 3)) + Val(p33(3, 3)) + Val(p33(4, 3)) + Val(p33(5, 3)) + Val(p33(6, 3)) + Val(p33(7, 3)) + Val(p33(8, 3)) + Val(p33(9, 3)) - kijun1.Sum()
 
             ' Negative differences keep the sign and also lose the leading zero: -0.33 shows
             ' "-.33".
@@ -712,8 +712,8 @@ Partial Public Class frmGraph2
             sin17.Text = p33(17, 3) - kijun2(8)
             sin18.Text = p33(18, 3) - kijun2(9)
 
-            ' Same fixed 36 as the front total.
-            sint2.Text = Val(p33(10, 3)) + Val(p33(11, 3)) + Val(p33(12, 3)) + Val(p33(13, 3)) + Val(p33(14, 3)) + Val(p33(15, 3)) + Val(p33(16, 3)) + Val(p33(17, 3)) + Val(p33(18, 3)) - 36
+            ' Less this nine's par, as for the front total.
+            sint2.Text = Val(p33(10, 3)) + Val(p33(11, 3)) + Val(p33(12, 3)) + Val(p33(13, 3)) + Val(p33(14, 3)) + Val(p33(15, 3)) + Val(p33(16, 3)) + Val(p33(17, 3)) + Val(p33(18, 3)) - kijun2.Sum()
 
             ave10.Text = Format(pnAve2B(1) - kijun2(1), "#.00")
             ave11.Text = Format(pnAve2B(2) - kijun2(2), "#.00")

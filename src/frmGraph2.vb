@@ -11,12 +11,10 @@ Partial Class frmGraph2
     Friend WithEvents lblParSco As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' A class-level Dim is Private. The array has two dimensions but no bounds yet, so it is
-    ''' Nothing until ReDim or an assignment gives it storage. Indexing it or reading its length
-    ''' before then throws a NullReferenceException. ReDim Preserve on a two-dimensional array can
-    ''' resize only the last dimension; changing the first one with Preserve fails at run time.
+    ''' A class-level Dim is Private. It holds (nine, tee, green) for each lbHalf row at index row
+    ''' + 1, one row for each course row of the club, so it is sized for every course row.
     ''' </summary>
-    Dim half_mei(,) As String
+    Dim half_mei(500, 3) As String
 
     ''' <summary>
     ''' These are instance fields, so each open copy of this form keeps its own values. Both start

@@ -196,8 +196,8 @@ Partial Public Class frmGraph3
         ' The Graphics object is released once drawing is done. The bitmap stays assigned to
         ' pbNenji.
         g.Dispose()
-        ' The count boxes ps1 to ps10 match year slots 1 to 10. A box whose count is zero keeps
-        ' its previous text.
+        ' The count boxes ps1 to ps10, TextBox40 and TextBox39 match year slots 1 to 12. A box
+        ' whose count is zero keeps its previous text.
         If nc(1) Then ps1.Text = nc(1)
         If nc(2) Then ps2.Text = nc(2)
         If nc(3) Then ps3.Text = nc(3)
@@ -208,6 +208,8 @@ Partial Public Class frmGraph3
         If nc(8) Then ps8.Text = nc(8)
         If nc(9) Then ps9.Text = nc(9)
         If nc(10) Then ps10.Text = nc(10)
+        If nc(11) Then TextBox40.Text = nc(11)
+        If nc(12) Then TextBox39.Text = nc(12)
 
         ' Each label's Top is 20 pixels below its bar's top edge at 300 - yd * average. Left steps
         ' by 55 for each slot, the same as the bar spacing.

@@ -36,6 +36,7 @@ Public Class frmGraph4
         Dim arSco(10) As Integer
         Dim arHs(10) As Integer
         Dim penHP As New Pen(System.Drawing.Color.Black, 1)
+        Dim pt As Single
 
         penHP.DashStyle = Drawing2D.DashStyle.Dot
         Dim Wn As System.Drawing.Color
@@ -59,6 +60,7 @@ Public Class frmGraph4
         For i = 1 To dohanct
             If doMei = dData(i, 4) Then
                 retu = retu + 1
+                pt = pt + Val(dData(i, 8))
                 For kk = 1 To playct
                     If dData(i, 2) = ppData(kk, 2, 1) And dData(i, 3) = ppData(kk, 4, 1) Then
                         p_id = kk
@@ -85,6 +87,7 @@ Public Class frmGraph4
             End If
         Next i
         txtRound.Text = retu
+        txtPt.Text = pt
         txtSeiseki.Text = arSyo(2) & "勝" & arSyo(3) & "敗" & arSyo(4) & "分"
         syori = arSyo(2) / (arSyo(2) + arSyo(3) + arSyo(4))
         If arSyo(2) <> 0 And arSyo(3) = 0 And arSyo(4) = 0 Then

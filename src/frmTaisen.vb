@@ -47,11 +47,12 @@ Public Class frmTaisen
                                 syosai()
                                 CalcSco()
                                 w_ggs = w_ggs + ggs
-                                ' A lower ggs than the partner's 5+6+7 total counts as a win.
-                                ' Best, worst and average use only fields 5+6.
-                                If ggs < Val(dData(i, 5)) + Val(dData(i, 6)) + Val(dData(i, 7)) Then
+                                ' A lower ggs than the partner's 5+6 total (FRONT9 + BACK9)
+                                ' counts as a win, as in frmGraph4. Best, worst and average use
+                                ' fields 5+6 too.
+                                If ggs < Val(dData(i, 5)) + Val(dData(i, 6)) Then
                                     dohanData(m, 2) = dohanData(m, 2) + 1
-                                ElseIf ggs > Val(dData(i, 5)) + Val(dData(i, 6)) + Val(dData(i, 7)) Then
+                                ElseIf ggs > Val(dData(i, 5)) + Val(dData(i, 6)) Then
                                     dohanData(m, 3) = dohanData(m, 3) + 1
                                 Else
                                     dohanData(m, 4) = dohanData(m, 4) + 1
@@ -99,6 +100,8 @@ Public Class frmTaisen
 
         doMei = dgvDohan.Item(0, crrentrow).Value
 
+        ' An open chart is closed, so the new one loads for the companion chosen now.
+        frmGraph4.Close()
         frmGraph4.Show()
     End Sub
 
@@ -112,6 +115,8 @@ Public Class frmTaisen
 
         doMei = dgvDohan.Item(0, crrentrow).Value
 
+        ' An open chart is closed, so the new one loads for the companion chosen now.
+        frmGraph4.Close()
         frmGraph4.Show()
     End Sub
 End Class

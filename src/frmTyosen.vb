@@ -36,8 +36,8 @@ Public Class frmTyosen
         Dim b As Image
         base = "" : test = ""
         path = System.Windows.Forms.Application.StartupPath
-        If path.EndsWith("\") = False Then
-            path += "\"
+        If path.EndsWith(System.IO.Path.DirectorySeparatorChar) = False Then
+            path += System.IO.Path.DirectorySeparatorChar
         End If
         ' FromFile throws if the image is missing from the startup folder.
         b = Image.FromFile(path + "gekitui2.gif")
@@ -152,8 +152,8 @@ Public Class frmTyosen
         lBrush = New SolidBrush(myColor)
 
         path = System.Windows.Forms.Application.StartupPath
-        If path.EndsWith("\") = False Then
-            path += "\"
+        If path.EndsWith(System.IO.Path.DirectorySeparatorChar) = False Then
+            path += System.IO.Path.DirectorySeparatorChar
         End If
         b = Image.FromFile(path + "gekitui3.gif")
 
@@ -163,18 +163,12 @@ Public Class frmTyosen
         If playct > 5 Then
             k = Fix(playct / 5)
             If k = 1 Then
+                ' With 6 to 9 rounds block 2 is still running: block 1's average is the goal the
+                ' running branch takes its target from, and no mark is awarded yet.
                 For i = 1 To 5
-                    n += s1(i)
-                Next
-                n = n / 5
-                n = n - 3
-                For i = 6 To 10
                     goal += s1(i)
                 Next
                 goal = goal / 5
-                If goal < n Then
-                    kk = kk + 1
-                End If
             Else
                 ' Each pass compares block k2 with block k2+1. The last pass leaves n and goal set
                 ' for blocks k-1 and k, which the drawing below reuses.
