@@ -47,8 +47,8 @@ Public Class frmKensaku
     End Sub
 
     ''' <summary>
-    ''' Only the first non-empty field is used, in the order keyword, memo, course. The window
-    ''' closes even when all are empty.
+    ''' Only the first non-empty field is used, in the order keyword, memo, course, then the
+    ''' score with its condition. The window closes even when all are empty.
     ''' </summary>
     Private Sub btnKensaku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKensaku.Click
         '検索語句のインプット処理
@@ -61,6 +61,8 @@ Public Class frmKensaku
         ElseIf cboClubKen.Text <> "" Then
             key = cboClubKen.Text
             KeyKensaku()  'キーワード検索
+        ElseIf txtjoken.Text <> "" Then
+            ScoKensaku(CInt(nudSco.Value), txtjoken.Text)  'スコア検索
         End If
         Me.Close()
     End Sub

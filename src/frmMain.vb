@@ -85,7 +85,7 @@ Public Class frmMain
     End Sub
 
     '   '   '   '保存   '   '   '
-    Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
+    Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click, popupSave.Click
         FileWright()
 
     End Sub
@@ -452,8 +452,12 @@ Public Class frmMain
                 'ｽｺｱA計算のための設定
                 bessco = 200
                 ' These values are set again after an import, just as on load, before anything is
-                ' redisplayed.
+                ' redisplayed; the totals MainHyoji adds to start from zero.
                 besput = 100
+                wossco = 0
+                wosput = 0
+                allscore = 0
+                allput = 0
 
                 'コースデータがある場合、表示
                 If playct <> 0 Then
@@ -468,11 +472,13 @@ Public Class frmMain
                 End If
 
                 reader.Close()
+                ' Only an import that went through is saved.
+                FileWright()
 
             Catch ex As Exception
                 ' Running out of lines makes ReadLine return Nothing, and the Split fails, which
                 ' lands here. Counts already read from the file keep their values, and rows read
-                ' so far stay in the arrays.
+                ' so far stay in the arrays, but nothing is written to the data files.
                 MessageBox.Show("次のエラーのためインポートすることができません。" & vbCrLf & ex.Message, Dai)
 
             Finally
@@ -485,7 +491,6 @@ Public Class frmMain
                 End If
             End Try
         End If
-        FileWright()
     End Sub
 
     Private Sub popupExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles popupExport.Click

@@ -439,24 +439,7 @@ Module modCalc
             CalcBeswos()                                        'ワーストベストスコア計算
             CalcTotalSaveOn()                                   '全体成功率計算
 
-            yc = frmMain.DataGridView1.Rows.Add()                                                           'ループ反復データグリッド設定
-            frmMain.DataGridView1.Item(0, yc).Value = Val(pData(1, 1))
-            frmMain.DataGridView1.Item(1, yc).Value = pData(2, 1)
-            frmMain.DataGridView1.Item(2, yc).Value = pData(3, 1)
-            frmMain.DataGridView1.Item(3, yc).Value = pData(4, 1)
-            frmMain.DataGridView1.Item(4, yc).Value = Val(gs(1))
-            frmMain.DataGridView1.Item(5, yc).Value = Val(gs(2))
-            frmMain.DataGridView1.Item(6, yc).Value = Val(gs(3))
-            frmMain.DataGridView1.Item(7, yc).Value = Val(ggs)
-            frmMain.DataGridView1.Item(8, yc).Value = Val(ggpu)
-            frmMain.DataGridView1.Item(9, yc).Value = Format(ritu(1), "##0.0%")
-            frmMain.DataGridView1.Item(10, yc).Value = Format(ritu(2), "##0.0%")
-            frmMain.DataGridView1.Item(11, yc).Value = Format(ritu(3), "##0.0%")
-            frmMain.DataGridView1.Item(12, yc).Value = Format(ritu(4), "##0.0%")
-            frmMain.DataGridView1.Item(13, yc).Value = Val(ba1)
-            frmMain.DataGridView1.Item(14, yc).Value = Val(pa1)
-            frmMain.DataGridView1.Item(15, yc).Value = Val(bo1)
-            frmMain.DataGridView1.Item(16, yc).Value = Val(wb1)
+            Call GyoHyoji()                                     'ループ反復データグリッド設定
         Next ct
 
         ' jun = 0 sorts ascending by column 1, and any other value sorts descending.
@@ -465,6 +448,32 @@ Module modCalc
         Else
             frmMain.DataGridView1.Sort(frmMain.DataGridView1.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds one row to the main list for the round just calculated (pData and the Calc values), in
+    ''' the 17 columns of its headers.
+    ''' </summary>
+    Sub GyoHyoji()
+        Dim yc As Integer
+        yc = frmMain.DataGridView1.Rows.Add()                                                           'ループ反復データグリッド設定
+        frmMain.DataGridView1.Item(0, yc).Value = Val(pData(1, 1))
+        frmMain.DataGridView1.Item(1, yc).Value = pData(2, 1)
+        frmMain.DataGridView1.Item(2, yc).Value = pData(3, 1)
+        frmMain.DataGridView1.Item(3, yc).Value = pData(4, 1)
+        frmMain.DataGridView1.Item(4, yc).Value = Val(gs(1))
+        frmMain.DataGridView1.Item(5, yc).Value = Val(gs(2))
+        frmMain.DataGridView1.Item(6, yc).Value = Val(gs(3))
+        frmMain.DataGridView1.Item(7, yc).Value = Val(ggs)
+        frmMain.DataGridView1.Item(8, yc).Value = Val(ggpu)
+        frmMain.DataGridView1.Item(9, yc).Value = Format(ritu(1), "##0.0%")
+        frmMain.DataGridView1.Item(10, yc).Value = Format(ritu(2), "##0.0%")
+        frmMain.DataGridView1.Item(11, yc).Value = Format(ritu(3), "##0.0%")
+        frmMain.DataGridView1.Item(12, yc).Value = Format(ritu(4), "##0.0%")
+        frmMain.DataGridView1.Item(13, yc).Value = Val(ba1)
+        frmMain.DataGridView1.Item(14, yc).Value = Val(pa1)
+        frmMain.DataGridView1.Item(15, yc).Value = Val(bo1)
+        frmMain.DataGridView1.Item(16, yc).Value = Val(wb1)
     End Sub
 
     Sub cDataClear()                                            'クラブデータ詳細クリア
@@ -673,27 +682,9 @@ Module modCalc
                     Call CalcPar()
                     Call CalcSaveOn()
 
-                    ' This layout differs from MainHyoji: total and putts share column 7 as
-                    ' "total(putts)", and later columns sit one to the left. CalcBeswos and
-                    ' CalcTotalSaveOn are not called, so the summary fields keep their values from
-                    ' the full list.
-                    yc = frmMain.DataGridView1.Rows.Add
-                    frmMain.DataGridView1.Item(0, yc).Value = pData(1, 1)
-                    frmMain.DataGridView1.Item(1, yc).Value = pData(2, 1)
-                    frmMain.DataGridView1.Item(2, yc).Value = pData(3, 1)
-                    frmMain.DataGridView1.Item(3, yc).Value = pData(4, 1)
-                    frmMain.DataGridView1.Item(4, yc).Value = gs(1)
-                    frmMain.DataGridView1.Item(5, yc).Value = gs(2)
-                    frmMain.DataGridView1.Item(6, yc).Value = gs(3)
-                    frmMain.DataGridView1.Item(7, yc).Value = CStr(ggs) & "(" & CStr(ggpu) & ")"
-                    frmMain.DataGridView1.Item(8, yc).Value = Format(ritu(1), "##0.0%")
-                    frmMain.DataGridView1.Item(9, yc).Value = Format(ritu(2), "##0.0%")
-                    frmMain.DataGridView1.Item(10, yc).Value = Format(ritu(3), "##0.0%")
-                    frmMain.DataGridView1.Item(11, yc).Value = Format(ritu(4), "##0.0%")
-                    frmMain.DataGridView1.Item(12, yc).Value = ba1
-                    frmMain.DataGridView1.Item(13, yc).Value = pa1
-                    frmMain.DataGridView1.Item(14, yc).Value = bo1
-                    frmMain.DataGridView1.Item(15, yc).Value = wb1
+                    ' The row is laid out as MainHyoji lays it. CalcBeswos and CalcTotalSaveOn are not
+                    ' called, so the summary fields keep their values from the full list.
+                    Call GyoHyoji()
 
                 End If
             Next i
@@ -710,5 +701,23 @@ Module modCalc
         frmMain.tscKensaku.SelectionLength = key.Length
         frmMain.Focus()
 
+    End Sub
+    ''' <summary>
+    ''' Lists in the main list the rounds whose total is the score (のみ), at least it (以上) or at
+    ''' most it (以下), as KeyKensaku lists its hits.
+    ''' </summary>
+    Sub ScoKensaku(ByVal sco As Integer, ByVal joken As String)
+        frmMain.DataGridView1.Rows.Clear()
+        For i As Integer = 1 To playct
+            p_id = i
+            Call syosai()
+            Call CalcSco()
+            If (joken = "のみ" And ggs = sco) Or (joken = "以上" And ggs >= sco) Or (joken = "以下" And ggs <= sco) Then
+                Call CalcPar()
+                Call CalcSaveOn()
+                Call GyoHyoji()
+            End If
+        Next i
+        frmMain.DataGridView1.Sort(frmMain.DataGridView1.Columns(1), If(jun = 0, System.ComponentModel.ListSortDirection.Ascending, System.ComponentModel.ListSortDirection.Descending))
     End Sub
 End Module

@@ -390,6 +390,7 @@ Module modCommon
         fileWriter.WriteLine(jun)
         fileWriter.WriteLine(CsGekiScoChk)
         fileWriter.WriteLine(CsGekiSco)
+        fileWriter.WriteLine(pkOp)
         'StreamWriterを閉じる
         fileWriter.Close()
     End Sub

@@ -76,11 +76,14 @@ Module Junbi
 
     Private Sub Tokei_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tokei.Tick
         For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If fm.Modal AndAlso fm.Visible AndAlso Mati.Count > 0 AndAlso fm.Tag IsNot "answered" Then
+            ' A dialog is answered on the tick after the one that first sees it, once it is laid out.
+            If fm.Modal AndAlso fm.Visible AndAlso Mati.Count > 0 AndAlso fm.Tag Is "seen" Then
                 fm.Tag = "answered"
                 Dim text = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mita.Add(If(text Is Nothing, fm.Text, CStr(text.GetValue(fm))))
                 Mati.Dequeue()(fm)
+            ElseIf fm.Modal AndAlso fm.Tag Is Nothing Then
+                fm.Tag = "seen"
             End If
         Next
         If Mati.Count = 0 Then Tokei.Stop()
@@ -104,5 +107,10 @@ Module Junbi
     ''' <summary>Raises a control's KeyUp as a key released in it would.</summary>
     Public Sub KeyUp(ByVal c As Control)
         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.D1)})
+    End Sub
+
+    ''' <summary>Queues the press of a file dialog's Save or Open button, for the file name preset.</summary>
+    Public Sub FileKotae()
+        Sousa(Sub(fm) fm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick())
     End Sub
 End Module
