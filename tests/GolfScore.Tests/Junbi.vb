@@ -49,6 +49,11 @@ Module Junbi
         Return File.ReadAllText(DataDir() & name, Encoding.GetEncoding("shift_jis"))
     End Function
 
+    ''' <summary>A new empty folder for a test's own files.</summary>
+    Public Function Folder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
     ''' <summary>What each answered dialog showed (a message box's text, else its title).</summary>
     Public Mita As New List(Of String)
     Private Mati As New Queue(Of Action(Of Form))
@@ -76,17 +81,28 @@ Module Junbi
 
     Private Sub Tokei_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tokei.Tick
         For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            ' A dialog is answered on the tick after the one that first sees it, once it is laid out.
-            If fm.Modal AndAlso fm.Visible AndAlso Mati.Count > 0 AndAlso fm.Tag Is "seen" Then
-                fm.Tag = "answered"
+            If Not fm.Modal OrElse Not fm.Visible Then Continue For
+            ' A dialog is answered on the tick after the one that first sees it, once it is laid
+            ' out, and again on later ticks while it stays open (a file dialog may still be busy).
+            If TypeOf fm.Tag Is Action(Of Form) Then
+                Kotaeru(fm, CType(fm.Tag, Action(Of Form)))
+            ElseIf fm.Tag Is "seen" AndAlso Mati.Count > 0 Then
                 Dim text = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mita.Add(If(text Is Nothing, fm.Text, CStr(text.GetValue(fm))))
-                Mati.Dequeue()(fm)
-            ElseIf fm.Modal AndAlso fm.Tag Is Nothing Then
+                fm.Tag = Mati.Dequeue()
+                Kotaeru(fm, CType(fm.Tag, Action(Of Form)))
+            ElseIf fm.Tag Is Nothing Then
                 fm.Tag = "seen"
             End If
         Next
-        If Mati.Count = 0 Then Tokei.Stop()
+    End Sub
+
+    Private Sub Kotaeru(ByVal fm As Form, ByVal action As Action(Of Form))
+        Try
+            action(fm)
+        Catch ex As InvalidOperationException
+            ' Not ready yet: tried again on the next tick.
+        End Try
     End Sub
 
     ''' <summary>Sets the text of the controls prefix1, prefix2, ... of a form, in order.</summary>

@@ -76,7 +76,7 @@ Public Class MainWindowTests
     Public Sub ExportThenImportKeepsTheDataAndTheSummary()
         Data("basic")
         F.frmMain.Show()
-        Dim path = IO.Path.GetTempFileName() & ".txt"
+        Dim path = IO.Path.Combine(Folder(), "export.txt")
         F.frmMain.SaveFileDialog1.FileName = path
         FileKotae()
         F.frmMain.popupExport.PerformClick()
@@ -99,7 +99,7 @@ Public Class MainWindowTests
     Public Sub AFailedImportSavesNothing()
         Data("basic")
         F.frmMain.Show()
-        Dim path = IO.Path.GetTempFileName()
+        Dim path = IO.Path.Combine(Folder(), "short.txt")
         IO.File.WriteAllLines(path, {"コースデータ", "2", ",サンプルCC,70.5,,,,,,,"}, Text.Encoding.GetEncoding("shift_jis"))
         Dim before = Yomu("PlayData.txt")
         F.frmMain.OpenFileDialog1.FileName = path
