@@ -5,6 +5,7 @@ Partial Public Class frmGraph2
 
 
     Private Sub btnSaisin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaisin.Click
+        frmSaisin.Close()
         frmSaisin.Show()
     End Sub
 

@@ -101,6 +101,18 @@ Public Class AnalysisTests
     End Sub
 
     <Fact>
+    Public Sub AnOpenTrendChartShowsTheCourseChosenNext()
+        Kidou("basic")
+        Dim g = Course("サンプルCC")
+        g.tbcGraph2.SelectedTab = g.TabPage7
+        g.btnSaisin.PerformClick()
+        g = Course("テスト高原GC")
+        g.tbcGraph2.SelectedTab = g.TabPage7
+        g.btnSaisin.PerformClick()
+        Assert.Equal(Dai & " - テスト高原GC 最新スコアグラフ", F.frmSaisin.Text)
+    End Sub
+
+    <Fact>
     Public Sub YearlyAnalysisCountsRoundsInAllTwelveYears()
         Kidou("basic")
         Dim y As Integer = Year(Now)
