@@ -352,6 +352,8 @@ Partial Public Class frmHensyu
         For a As Integer = 1 To 4
             allRitu(a) = 0
         Next a
+        'プレー者内を日付順にソートする
+        pSort()
         ' Each player is reloaded with syosai and run through the same calculations, so the totals
         ' include the edit just copied into ppData.
         For i = 1 To playct
@@ -450,8 +452,6 @@ Partial Public Class frmHensyu
 
         '同伴者をソートする
         dSort()
-        'プレー者内を日付順にソートする
-        pSort()
 
         'フォームメインのリストをクリア
         frmMain.DataGridView1.Rows.Clear()

@@ -522,6 +522,7 @@ Partial Public Class frmTuika
             '全てのデータのスコア計算
             allscore = 0
             allput = 0
+            Call pSort()
 
             For i = 1 To playct
                 ' p_id selects the round that syosai and the Calc routines work on.
@@ -560,7 +561,6 @@ Partial Public Class frmTuika
 
             '同伴者、プレイヤー、日付の新しい順にソート
             Call dSort()
-            Call pSort()
 
             With GolfScore.frmMain
                 'サマリの全てをクリア

@@ -3,12 +3,12 @@ Public Class RoundTests
 
     Private Shared ReadOnly Scores As Object() = {5, 4, 4, 5, 5, 4, 3, 5, 4, 4, 5, 3, 4, 5, 4, 3, 5, 4}
 
-    Private Sub Tuika(ByVal ob As Boolean)
+    Private Sub Tuika(ByVal ob As Boolean, Optional ByVal hi As Date = #7/7/2024#)
         Data("basic")
         F.frmMain.Show()
         F.frmMain.tsbToroku.PerformClick()
         Dim t = F.frmTuika
-        t.p_day.Value = New Date(2024, 7, 7)
+        t.p_day.Value = hi
         t.cboClub.SelectedIndex = 0
         t.cboTee.SelectedIndex = 0
         t.cboGreen.SelectedIndex = 0
@@ -40,6 +40,13 @@ Public Class RoundTests
     Public Sub AddingARoundWithoutOBStoresAnEmptySwitch()
         Tuika(False)
         Assert.Equal("", ppData(4, 10, 1))
+    End Sub
+
+    <Fact>
+    Public Sub AddingAnEarlierRoundShowsTheTrendInDateOrder()
+        ' Running averages in date order: 76, 81, 83, 81.5.
+        Tuika(False, #3/10/2024#)
+        Assert.Equal("-1.5 (^o^)/", F.frmMain.txtPts.Text)
     End Sub
 
     <Fact>
