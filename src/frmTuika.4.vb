@@ -522,6 +522,7 @@ Partial Public Class frmTuika
             '全てのデータのスコア計算
             allscore = 0
             allput = 0
+            ' The rounds are put in date order first, so totalHyoji's trend follows the dates.
             Call pSort()
 
             For i = 1 To playct
@@ -559,7 +560,7 @@ Partial Public Class frmTuika
                 Next
             End If
 
-            '同伴者、プレイヤー、日付の新しい順にソート
+            '同伴者を日付順にソート（プレイヤーは集計の前にソート済み）
             Call dSort()
 
             With GolfScore.frmMain
