@@ -15,9 +15,15 @@ Public Class frmDataimport
     Dim thc() As String
     Dim k1 As String
     Dim i, j As Integer
-    k1 = Replace(gdata.Lines(0), "<count>", "")
+    If gdata.Lines.Length = 0 Then
+      k1 = ""
+    Else
+      k1 = Replace(gdata.Lines(0), "<count>", "")
+    End If
     ' Val gives 0 for a missing or non-numeric count, and then no course is read.
     kazu = CInt(Val(Replace(k1, "</count>", "")))
+    ' Only course blocks whose 8 lines are all present are read.
+    kazu = Math.Min(kazu, (gdata.Lines.Length - 1) \ 8)
     For i = 0 To kazu - 1
       imclub(i) = Replace(gdata.Lines(i * 8 + 1), "<club>", "")
       imclub(i) = Replace(imclub(i), "</club>", "")
