@@ -20,7 +20,7 @@ Public Class frmDohan
             ListName()
             ListRound()
             ' Selecting the first name raises SelectedIndexChanged, which rebuilds the grid and
-            ' fills dohan_No. ListRound does not fill it.
+            ' fills dohan_No. ListRound fills it as well.
             lbDohan.SelectedIndex = 0
         End If
 
@@ -96,12 +96,15 @@ Public Class frmDohan
 
         Dim i As Integer
         Dim j As Integer
+        Dim K As Integer
         dgvGohan.Rows.Clear()
 
         For j = 1 To dohanct
             ' This matches on the text box, so after a rename the grid lists the rounds under the
             ' new name.
             If txtName.Text = dData(j, 4) Then
+                K = K + 1
+                dohan_No(K) = dData(j, 1)
                 i = dgvGohan.Rows.Add
                 dgvGohan(0, i).Value = dData(j, 2)
                 dgvGohan(1, i).Value = dData(j, 3)
@@ -113,6 +116,7 @@ Public Class frmDohan
             End If
         Next
 
+        dohan_No(0) = K
 
     End Sub
 
