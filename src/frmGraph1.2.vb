@@ -12,6 +12,7 @@ Partial Class frmGraph1
             ' A new bitmap is made on each call at the box's current size. The pie (140 by 140 at
             ' the origin) and the legend (x from 150, y from 40 to 140) use fixed coordinates, so
             ' the box needs room for them.
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
             Gr3 = Graphics.FromImage(.Image)
@@ -62,7 +63,7 @@ Partial Class frmGraph1
         YoutoDr5 = S1ct(1) + S1ct(2) + S1ct(3) + S1ct(4) + S1ct(5) + S1ct(6) + S1ct(7)
 
         For i = 1 To 7
-            HariArray(i) = S1ct(i) / YoutoDr5
+            If YoutoDr5 > 0 Then HariArray(i) = S1ct(i) / YoutoDr5
             ' Assigning the Single to an Integer rounds to whole degrees, so the seven slices can
             ' add up to a few degrees more or less than 360. For example, a share of 0.25 gives
             ' 90.
@@ -159,19 +160,23 @@ Partial Class frmGraph1
         Gr3.FillRectangle(yorit3, 150, 100, 20, 10)
         Gr3.FillRectangle(pyrit3, 150, 115, 20, 10)
         Gr3.FillRectangle(royrit3, 150, 130, 20, 10)
-        Gr3.DrawString("EGL.UNDER".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 40)
-        Gr3.DrawString("BARDER".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 55)
-        Gr3.DrawString("PAR".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 70)
-        Gr3.DrawString("BOGEY".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 85)
-        Gr3.DrawString("D.BOGEY".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 100)
-        Gr3.DrawString("T.BOGEY".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 115)
-        Gr3.DrawString("T.B.OVER".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 130)
+        Dim lblFont As New Font("MS UI Gothic", 9)
+        Gr3.DrawString("EGL.UNDER".ToString, lblFont, Brushes.Black, 170, 40)
+        Gr3.DrawString("BARDER".ToString, lblFont, Brushes.Black, 170, 55)
+        Gr3.DrawString("PAR".ToString, lblFont, Brushes.Black, 170, 70)
+        Gr3.DrawString("BOGEY".ToString, lblFont, Brushes.Black, 170, 85)
+        Gr3.DrawString("D.BOGEY".ToString, lblFont, Brushes.Black, 170, 100)
+        Gr3.DrawString("T.BOGEY".ToString, lblFont, Brushes.Black, 170, 115)
+        Gr3.DrawString("T.B.OVER".ToString, lblFont, Brushes.Black, 170, 130)
+        worit3.Dispose() : purit3.Dispose() : harit3.Dispose() : orit3.Dispose()
+        yorit3.Dispose() : pyrit3.Dispose() : royrit3.Dispose()
         ' Gr3 is released here because it is reused for the second chart.
         Gr3.Dispose()
 
 
         'グラフィックス初期化2
         With pbScosho2
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
             Gr3 = Graphics.FromImage(.Image)
@@ -329,13 +334,16 @@ Partial Class frmGraph1
         Gr3.FillRectangle(royrit4, 150, 130, 20, 10)
         ' The ampersand binds looser than the minus, so P2(1) - 1.ToString is worked out first as
         ' the number 70. The labels read ～70, 71～80 and so on up to 121～.
-        Gr3.DrawString("～" & P2(1) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 40)
-        Gr3.DrawString(P2(1) & "～" & P2(2) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 55)
-        Gr3.DrawString(P2(2) & "～" & P2(3) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 70)
-        Gr3.DrawString(P2(3) & "～" & P2(4) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 85)
-        Gr3.DrawString(P2(4) & "～" & P2(5) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 100)
-        Gr3.DrawString(P2(5) & "～" & P2(6) - 1.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 115)
-        Gr3.DrawString(P2(6) & "～".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 170, 130)
+        Gr3.DrawString("～" & P2(1) - 1.ToString, lblFont, Brushes.Black, 170, 40)
+        Gr3.DrawString(P2(1) & "～" & P2(2) - 1.ToString, lblFont, Brushes.Black, 170, 55)
+        Gr3.DrawString(P2(2) & "～" & P2(3) - 1.ToString, lblFont, Brushes.Black, 170, 70)
+        Gr3.DrawString(P2(3) & "～" & P2(4) - 1.ToString, lblFont, Brushes.Black, 170, 85)
+        Gr3.DrawString(P2(4) & "～" & P2(5) - 1.ToString, lblFont, Brushes.Black, 170, 100)
+        Gr3.DrawString(P2(5) & "～" & P2(6) - 1.ToString, lblFont, Brushes.Black, 170, 115)
+        Gr3.DrawString(P2(6) & "～".ToString, lblFont, Brushes.Black, 170, 130)
+        lblFont.Dispose()
+        worit4.Dispose() : purit4.Dispose() : harit4.Dispose() : orit4.Dispose()
+        yorit4.Dispose() : pyrit4.Dispose() : royrit4.Dispose()
         Gr3.Dispose()
 
         Dim X_S As Integer
