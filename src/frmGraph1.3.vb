@@ -24,10 +24,12 @@ Partial Public Class frmGraph1
         myPen.Color = Color.FromArgb(128, 128, 255)
         myColor = Color.FromArgb(128, 128, 255)
         myBrush = New SolidBrush(myColor)
+        Dim myFont As New Font("MS UI Gothic", 9)
 
         '★パイグラフ描写
         With pbSave1
             ' Bitmap オブジェクトを作成し PictureBox に対応付ける
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             ' The bitmap matches the box size and is shown unscaled, so every drawing coordinate
             ' below is a pixel of the PictureBox.
@@ -60,17 +62,17 @@ Partial Public Class frmGraph1
             allRitu(i) = allRitu(i) / playct
         Next i
 
-        g.DrawString("ﾊﾟｰｾｰﾌﾞ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 140, 5)
-        g.DrawString("TOTAL".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 47, 20)
-        g.DrawString("PAR3".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 130, 20)
-        g.DrawString("PAR4".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 198, 20)
-        g.DrawString("PAR5".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 268, 20)
+        g.DrawString("ﾊﾟｰｾｰﾌﾞ率".ToString, myFont, Brushes.Black, 140, 5)
+        g.DrawString("TOTAL".ToString, myFont, Brushes.Black, 47, 20)
+        g.DrawString("PAR3".ToString, myFont, Brushes.Black, 130, 20)
+        g.DrawString("PAR4".ToString, myFont, Brushes.Black, 198, 20)
+        g.DrawString("PAR5".ToString, myFont, Brushes.Black, 268, 20)
 
-        g.DrawString("ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 490, 5)
-        g.DrawString("TOTAL".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 392, 20)
-        g.DrawString("PAR3".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 473, 20)
-        g.DrawString("PAR4".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 543, 20)
-        g.DrawString("PAR5".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 615, 20)
+        g.DrawString("ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, myFont, Brushes.Black, 490, 5)
+        g.DrawString("TOTAL".ToString, myFont, Brushes.Black, 392, 20)
+        g.DrawString("PAR3".ToString, myFont, Brushes.Black, 473, 20)
+        g.DrawString("PAR4".ToString, myFont, Brushes.Black, 543, 20)
+        g.DrawString("PAR5".ToString, myFont, Brushes.Black, 615, 20)
 
         For n = 1 To 2
             ' Sweep is in degrees, rounded to Integer. Example: 0.625 * 360 = 225. The start angle
@@ -79,7 +81,7 @@ Partial Public Class frmGraph1
             g.FillPie(myBrush, 40 + (n - 1) * 345, 40, 50, 50, 270, pAngle(n))
             g.DrawEllipse(myPen, 40 + (n - 1) * 345, 40, 50, 50)
             ' The % format multiplies by 100, so 0.625 shows as "62.5%".
-            g.DrawString(Format(allRitu(n), "##0.0%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 55 + (n - 1) * 345, 95)
+            g.DrawString(Format(allRitu(n), "##0.0%").ToString, myFont, Brushes.Black, 55 + (n - 1) * 345, 95)
         Next
 
         'パー・ボギー率計算
@@ -141,7 +143,7 @@ Partial Public Class frmGraph1
                 ' pixels right, which matches the TOTAL pies and the headers.
                 g.FillPie(myBrush, 120 + (iPar - 1) * 70 + (i - 1) * 345, 40, 50, 50, 270, sr(i, iPar))
                 g.DrawEllipse(myPen, 120 + (iPar - 1) * 70 + (i - 1) * 345, 40, 50, 50)
-                g.DrawString(Format(pr(i, iPar), "##0.0%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 60 + iPar * 70 + (i - 1) * 345, 95)
+                g.DrawString(Format(pr(i, iPar), "##0.0%").ToString, myFont, Brushes.Black, 60 + iPar * 70 + (i - 1) * 345, 95)
             Next iPar
         Next i
 
@@ -152,6 +154,7 @@ Partial Public Class frmGraph1
         '★ヤーセーブ描写
         With pbSave2
             ' Bitmap オブジェクトを作成し PictureBox に対応付ける
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
 
@@ -285,9 +288,9 @@ Partial Public Class frmGraph1
 
         Next n
 
-        g.DrawString("ヤード別セーブ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 5, 5)
-        g.DrawString("パーセーブ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 475, 10)
-        g.DrawString("ボギーセーブ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 585, 10)
+        g.DrawString("ヤード別セーブ率".ToString, myFont, Brushes.Black, 5, 5)
+        g.DrawString("パーセーブ率".ToString, myFont, Brushes.Black, 475, 10)
+        g.DrawString("ボギーセーブ率".ToString, myFont, Brushes.Black, 585, 10)
 
         ' The legend swatches are drawn 6 wide, then both pens are set back to 3.
         myPenP.Width = 6
@@ -311,11 +314,11 @@ Partial Public Class frmGraph1
             ' The x offset depends on the digit count (100 at 0, two digits at 5, one digit at
             ' 10), which right-aligns the axis labels against x = 20.
             If iPar >= 100 Then
-                g.DrawString(iPar, New Font("MS UI Gothic", 9), Brushes.Black, 0, 175 - iPar * dans)
+                g.DrawString(iPar, myFont, Brushes.Black, 0, 175 - iPar * dans)
             ElseIf iPar >= 10 And iPar < 100 Then
-                g.DrawString(iPar, New Font("MS UI Gothic", 9), Brushes.Black, 5, 175 - iPar * dans)
+                g.DrawString(iPar, myFont, Brushes.Black, 5, 175 - iPar * dans)
             Else
-                g.DrawString(iPar, New Font("MS UI Gothic", 9), Brushes.Black, 10, 175 - iPar * dans)
+                g.DrawString(iPar, myFont, Brushes.Black, 10, 175 - iPar * dans)
             End If
         Next iPar
         For i = 1 To 9
@@ -332,12 +335,19 @@ Partial Public Class frmGraph1
             ' Each band takes 74 pixels: the par bar at +42 and the bogey bar at +75, each 20
             ' wide. The last bogey bar ends at 42 + 8*74 + 33 + 20 = 687, inside the 690 axis end.
             g.FillRectangle(myBrushP, 42 + (i - 1) * 74, 180 - yardSr(i, 1), 20, yardSr(i, 1))
-            g.DrawString(Format(yardPr(i, 1), "##0.0%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 42 + (i - 1) * 74, 185)
+            g.DrawString(Format(yardPr(i, 1), "##0.0%").ToString, myFont, Brushes.Black, 42 + (i - 1) * 74, 185)
             g.FillRectangle(myBrushB, 75 + (i - 1) * 74, 180 - yardSr(i, 2), 20, yardSr(i, 2))
-            g.DrawString(Format(yardPr(i, 2), "##0.0%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 75 + (i - 1) * 74, 185)
+            g.DrawString(Format(yardPr(i, 2), "##0.0%").ToString, myFont, Brushes.Black, 75 + (i - 1) * 74, 185)
         Next i
 
         g.Dispose()
+        myPen.Dispose()
+        myBrush.Dispose()
+        myPenP.Dispose()
+        myPenB.Dispose()
+        myBrushP.Dispose()
+        myBrushB.Dispose()
+        myFont.Dispose()
 
         '各値設定
         txtHole1.Text = par(0, 1) + par(0, 2) + par(0, 3) & "ホール中"
