@@ -14,6 +14,7 @@ Partial Public Class frmGraph1
         Dim gBru2 As System.Drawing.SolidBrush
         Dim gPen3 As System.Drawing.Pen
         Dim gBru3 As System.Drawing.SolidBrush
+        Dim gFont As New System.Drawing.Font("MS UI Gothic", 9)
 
         Dim gr As System.Drawing.Graphics
         Dim i, k, j As Integer
@@ -32,6 +33,7 @@ Partial Public Class frmGraph1
         ' A new bitmap sized to the box is made on every call, so earlier drawing never shows
         ' through.
         With pbShut1
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
             gr = Graphics.FromImage(.Image)
@@ -72,26 +74,26 @@ Partial Public Class frmGraph1
         Next
 
         'ラベル表示
-        gr.DrawString("ﾊﾟｰｵﾝ率".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("ﾊﾟｰｵﾝ率".ToString, gFont, _
                    System.Drawing.Brushes.Black, 140, 5)
-        gr.DrawString("TOTAL".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("TOTAL".ToString, gFont, _
                    System.Drawing.Brushes.Black, 47, 20)
-        gr.DrawString("PAR3".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR3".ToString, gFont, _
                    System.Drawing.Brushes.Black, 130, 20)
-        gr.DrawString("PAR4".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR4".ToString, gFont, _
                    System.Drawing.Brushes.Black, 198, 20)
-        gr.DrawString("PAR5".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR5".ToString, gFont, _
                    System.Drawing.Brushes.Black, 268, 20)
 
-        gr.DrawString("ﾎﾞｷﾞｰｵﾝ率".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("ﾎﾞｷﾞｰｵﾝ率".ToString, gFont, _
                     System.Drawing.Brushes.Black, 490, 5)
-        gr.DrawString("TOTAL".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("TOTAL".ToString, gFont, _
                    System.Drawing.Brushes.Black, 392, 20)
-        gr.DrawString("PAR3".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR3".ToString, gFont, _
                    System.Drawing.Brushes.Black, 473, 20)
-        gr.DrawString("PAR4".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR4".ToString, gFont, _
                    System.Drawing.Brushes.Black, 543, 20)
-        gr.DrawString("PAR5".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("PAR5".ToString, gFont, _
                    System.Drawing.Brushes.Black, 615, 20)
 
         For j = 3 To 4
@@ -109,7 +111,7 @@ Partial Public Class frmGraph1
             'を、第2引数にY座標をそれ
             'ぞれセットする。
             gr.DrawString(Format(allRitu(j), "##0.0%").ToString, _
-                         New System.Drawing.Font("MS UI Gothic", 9), _
+                         gFont, _
                          System.Drawing.Brushes.Black, 55 + (j - 3) * 345, 95)
         Next
 
@@ -194,7 +196,7 @@ Partial Public Class frmGraph1
                 'を、第2引数にY座標をそれ
                 'ぞれセットする。
                 gr.DrawString(Format(ritu(k, j), "##0.0%").ToString, _
-                             New System.Drawing.Font("MS UI Gothic", 9), _
+                             gFont, _
                              System.Drawing.Brushes.Black, 60 + j * 70 + (k - 1) * 345, 95)
             Next
         Next
@@ -208,6 +210,7 @@ Partial Public Class frmGraph1
         Dim ritu_o(9, 4) As Single
 
         With pbShut2
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
             gr = Graphics.FromImage(.Image)
@@ -332,12 +335,12 @@ Partial Public Class frmGraph1
         Next
 
         'ラベル表示
-        gr.DrawString("ヤード別オン率".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("ヤード別オン率".ToString, gFont, _
                    System.Drawing.Brushes.Black, 5, 5)
 
-        gr.DrawString("パーオン率".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("パーオン率".ToString, gFont, _
                   System.Drawing.Brushes.Black, 475, 10)
-        gr.DrawString("ボギーオン率".ToString, New System.Drawing.Font("MS UI Gothic", 9), _
+        gr.DrawString("ボギーオン率".ToString, gFont, _
            System.Drawing.Brushes.Black, 585, 10)
 
         ' The legend swatches are drawn 6 wide, then the pens go back to 3.
@@ -365,13 +368,13 @@ Partial Public Class frmGraph1
             ' The x offset shifts by digit count so the labels right-align against the axis at x
             ' 20.
             If j >= 100 Then
-                gr.DrawString(j, New System.Drawing.Font("MS UI Gothic", 9), _
+                gr.DrawString(j, gFont, _
                        System.Drawing.Brushes.Black, 0, 175 - (j * sngT))
             ElseIf j >= 10 And j < 100 Then
-                gr.DrawString(j, New System.Drawing.Font("MS UI Gothic", 9), _
+                gr.DrawString(j, gFont, _
                       System.Drawing.Brushes.Black, 5, 175 - (j * sngT))
             Else
-                gr.DrawString(j, New System.Drawing.Font("MS UI Gothic", 9), _
+                gr.DrawString(j, gFont, _
                       System.Drawing.Brushes.Black, 10, 175 - (j * sngT))
             End If
         Next
@@ -392,17 +395,25 @@ Partial Public Class frmGraph1
             ' 690.
             gr.FillRectangle(gBru2, 42 + (k - 1) * 74, 180 - paoGr(k, 1), 20, paoGr(k, 1))
             gr.DrawString(Format(ritu_o(k, 1), "##0.0%").ToString, _
-                         New System.Drawing.Font("MS UI Gothic", 9), _
+                         gFont, _
                          System.Drawing.Brushes.Black, 42 + (k - 1) * 74, 185)
 
             gr.FillRectangle(gBru3, 75 + (k - 1) * 74, 180 - paoGr(k, 2), 20, paoGr(k, 2))
             gr.DrawString(Format(ritu_o(k, 2), "##0.0%").ToString, _
-                         New System.Drawing.Font("MS UI Gothic", 9), _
+                         gFont, _
                          System.Drawing.Brushes.Black, 75 + (k - 1) * 74, 185)
         Next
 
         'グラフ描画終了
         gr.Dispose()
+
+        gFont.Dispose()
+        gPen1.Dispose()
+        gPen2.Dispose()
+        gPen3.Dispose()
+        gBru1.Dispose()
+        gBru2.Dispose()
+        gBru3.Dispose()
 
         '===== テキストに值を設定 =====
         txtHole21.Text = Pa(0, 1) + Pa(0, 2) + Pa(0, 3) & "ホール中"
