@@ -106,7 +106,7 @@ Partial Public Class frmGraph1
         ' lines fall at 60, 80 and 100 (y 180, 120 and 60).
         For i = 0 To w Step 20
             g.DrawLine(pen1, CType(30, Single), CType(180 - i * Point, Single), CType(320, Single), CType(180 - i * Point, Single))
-            If jj + i * Point < 100 Then
+            If jj + i < 100 Then
                 xOfs = 5
             Else
                 xOfs = 0
@@ -231,7 +231,7 @@ Partial Public Class frmGraph1
 
             For i = 0 To w Step 20
                 g.DrawLine(pen1, CType(30, Single), CType(180 - i * Point, Single), CType(320, Single), CType(180 - i * Point, Single))
-                If kk + i * Point < 100 Then
+                If kk + i < 100 Then
                     g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
                 Else
                     g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
@@ -365,7 +365,7 @@ Partial Public Class frmGraph1
         For i = 0 To w Step 20
             ' The grid lines here run to x = 680 so they span all twelve month bars.
             g.DrawLine(pen1, CType(30, Single), CType(180 - i * Point, Single), CType(680, Single), CType(180 - i * Point, Single))
-            If 60 + i * Point < 100 Then
+            If 60 + i < 100 Then
                 g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
             Else
                 g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
