@@ -54,7 +54,9 @@ Partial Public Class frmGraph1
 
         'グラフの描画先とするImageオブジェクトを作成する
         With pbScore
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             .SizeMode = PictureBoxSizeMode.Normal
         End With
         'ImageオブジェトクからGraphicsオブジェクトを作成する
@@ -136,11 +138,12 @@ Partial Public Class frmGraph1
 
 
         'タイトルを書く
-        g.DrawString("スコア推移表".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 5, 5)
+        Dim scoreFont As New Font("MS UI Gothic", 9)
+        g.DrawString("スコア推移表".ToString(), scoreFont, Brushes.Black, 5, 5)
         g.DrawLine(Drawing.Pens.Black, 50, 50, 50, 330)  ' 線を引く（両軸）
         g.DrawLine(Drawing.Pens.Black, 50, 330, 600, 330)
-        g.DrawString("スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 535, 20)
-        g.DrawString("平均スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 535, 40)
+        g.DrawString("スコア".ToString(), scoreFont, Brushes.Black, 535, 20)
+        g.DrawString("平均スコア".ToString(), scoreFont, Brushes.Black, 535, 40)
         ' The legend swatches are drawn 6 wide, then the pens return to 3 for the data lines.
         colorBlue.Width = 6    '太さを６
         colorred.Width = 6    '太さを６
@@ -153,7 +156,7 @@ Partial Public Class frmGraph1
         For i As Integer = 1 To moma2
             ' Grid values are placed 5 pixels above their line so the text sits beside it.
             g.DrawLine(colorblack, 50, 330 - (i * mome1), 600, 330 - (i * mome1))
-            g.DrawString((Minsuu + (i * 10)).ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 25, 325 - (i * mome1))
+            g.DrawString((Minsuu + (i * 10)).ToString(), scoreFont, Brushes.Black, 25, 325 - (i * mome1))
         Next
 
         '軸座標を描画する
@@ -161,7 +164,7 @@ Partial Public Class frmGraph1
             ' Column i is at x = 90 + 55 * (i - 1), which equals the 35 + 55 * i used for the data
             ' lines.
             g.DrawLine(colorblack, 90 + (55 * (i - 1)), 50, 90 + (55 * (i - 1)), 330)
-            g.DrawString(label(i).ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 75 + ((i - 1) * 55), 335)
+            g.DrawString(label(i).ToString(), scoreFont, Brushes.Black, 75 + ((i - 1) * 55), 335)
         Next
 
         ' A single round has no segment to join, so a 4-pixel tick at x 88 to 92 marks it.
@@ -242,6 +245,10 @@ Partial Public Class frmGraph1
         End If
 
         g.Dispose()
+        scoreFont.Dispose()
+        colorblack.Dispose()
+        colorBlue.Dispose()
+        colorred.Dispose()
 
     End Sub
 
