@@ -97,6 +97,7 @@ Partial Public Class frmGraph2
                 g.DrawImage(img3, (k - 1) * 20, 3, img3.Width, img3.Height)
             Next
             g.Dispose()
+            img3.Dispose()
         End If
 
     End Sub
@@ -130,8 +131,10 @@ Partial Public Class frmGraph2
         m.DashStyle = Drawing2D.DashStyle.Dot             'ScaleLine 点線
         h = New Pen(cCsMw, 3)                             'スコア        （薄い青）
         k = New Pen(cSckw, 3)                             '平均スコア（薄い赤）
+        Dim fnt As New Font("MS UI Gothic", 9)
 
         With pbCsScore
+            If .Image IsNot Nothing Then .Image.Dispose()
             'イメージをPictureBox1に設定
             .Image = New Bitmap(CType(.Size.Width, Integer), _
             .Size.Height)
@@ -175,8 +178,8 @@ Partial Public Class frmGraph2
                 hs(i) = hct(i)            'スコアの累積平均
                 sttu(i) = ildsc(i)        '再表示（グラフソース）をする
             Next i
-            btnLeft2.Enabled = False
-            btnRight2.Enabled = False
+            btnLeft1.Enabled = False
+            btnRight1.Enabled = False
             ic = hS_y
         Else
             y = 0
@@ -235,15 +238,15 @@ Partial Public Class frmGraph2
         max_y = h_max - osc       ' y 最大縦幅
 
         '表題設定
-        g.DrawString(csMei & " スコア推移表".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 5, 5)
+        g.DrawString(csMei & " スコア推移表".ToString(), fnt, Brushes.Black, 5, 5)
 
         'キャンバス
         g.DrawLine(Pens.Black, 50, 40, 50, 330)                  '縦軸           グラフの中身
         g.DrawLine(Pens.Black, 50, 330, 600, 330)                '横軸           グラフの中身
 
         'キャンバス付随
-        g.DrawString("スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 535, 10)       'スコア
-        g.DrawString("平均スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 535, 30)     '平均スコア
+        g.DrawString("スコア".ToString(), fnt, Brushes.Black, 535, 10)       'スコア
+        g.DrawString("平均スコア".ToString(), fnt, Brushes.Black, 535, 30)     '平均スコア
 
         '色見本
         h.Width = 6
@@ -259,7 +262,7 @@ Partial Public Class frmGraph2
         For i = 0 To max_y Step 10      '目盛の色
             ' Gridline every 10 points, e.g. with 14 px per point, lines at y 330, 190 and 50.
             g.DrawLine(m, 50, 330 - i * s_size, 600, 330 - i * s_size)        'グラフへ目盛線を引く：左縦軸
-            g.DrawString((osc + i).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 25, 330 - i * s_size + (-5))       'グラフへ目盛り数字を描く：左縦軸
+            g.DrawString((osc + i).ToString, fnt, Brushes.Black, 25, 330 - i * s_size + (-5))       'グラフへ目盛り数字を描く：左縦軸
         Next
 
 
@@ -270,7 +273,7 @@ Partial Public Class frmGraph2
             g.DrawLine(m, 50 + 40 + (55 * i), 40, 50 + 40 + (55 * i), 330)        '各目盛に縦線を引く
             '
             If ildsc(1 + i) <> "" Then
-                g.DrawString(sttu(1 + i).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 50 + 25 + (i * 55), 335)   '各目盛に項目を追記：横軸
+                g.DrawString(sttu(1 + i).ToString, fnt, Brushes.Black, 50 + 25 + (i * 55), 335)   '各目盛に項目を追記：横軸
             End If
         Next
 
@@ -377,6 +380,10 @@ Partial Public Class frmGraph2
         '
 
         g.Dispose()
+        fnt.Dispose()
+        m.Dispose()
+        h.Dispose()
+        k.Dispose()
 
     End Sub
 

@@ -69,8 +69,8 @@ Partial Public Class frmGraph2
                 sayo(n) = sayo2(n)
             Next n
             bn = i2
-            btnLeft1.Enabled = False
-            btnRight1.Enabled = False
+            btnLeft2.Enabled = False
+            btnRight2.Enabled = False
         Else    '11件以上ある時
 
             Dim n2 As Integer = 0
