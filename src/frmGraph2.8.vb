@@ -134,8 +134,11 @@ Partial Public Class frmGraph2
         schcolor2 = Color.FromArgb(255, 77, 77)
         scrColor2 = New SolidBrush(schcolor2)
         Dim aa As System.Drawing.Graphics
+        Dim lblFont As New System.Drawing.Font("MS UI Gothic", 9)
         With pbHalf
+            Dim oldImg As System.Drawing.Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             .SizeMode = PictureBoxSizeMode.Normal
             aa = System.Drawing.Graphics.FromImage(.Image)
         End With
@@ -166,8 +169,8 @@ Partial Public Class frmGraph2
         count4 = 100 / (jk)
         jz = 0 - min_y * count4
 
-        aa.DrawString("スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 345, 7)
-        aa.DrawString("パット".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 415, 7)
+        aa.DrawString("スコア".ToString, lblFont, System.Drawing.Brushes.Black, 345, 7)
+        aa.DrawString("パット".ToString, lblFont, System.Drawing.Brushes.Black, 415, 7)
 
         ' Legend swatches are drawn 6 px thick, and the pens go back to 3 px before the round
         ' lines in the second chart use them.
@@ -186,9 +189,9 @@ Partial Public Class frmGraph2
             If min_y + i < 0 Or min_y + i > 9 Then
                 ' Under Option Strict Off, Integer + String adds numerically, so the label is the
                 ' number min_y + i.
-                aa.DrawString((min_y + (i.ToString)), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 12, 122 - i * count4)
+                aa.DrawString((min_y + (i.ToString)), lblFont, System.Drawing.Brushes.Black, 12, 122 - i * count4)
             Else
-                aa.DrawString((min_y + (i.ToString)), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 15, 122 - i * count4)
+                aa.DrawString((min_y + (i.ToString)), lblFont, System.Drawing.Brushes.Black, 15, 122 - i * count4)
             End If
         Next
 
@@ -214,7 +217,9 @@ Partial Public Class frmGraph2
         '*************************************************
         aa.Dispose()
         With pbHoleSuii
+            Dim oldImg As System.Drawing.Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             .SizeMode = PictureBoxSizeMode.Normal
             aa = System.Drawing.Graphics.FromImage(.Image)
         End With
@@ -280,8 +285,8 @@ Partial Public Class frmGraph2
         aa.DrawLine(awkwhite2, 30, 130, 30 + 445, 130)
         aa.DrawLine(awkwhite2, 30, 130 - 110, 30, 130)
 
-        aa.DrawString("スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 375, 7)
-        aa.DrawString("パット".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 445, 7)
+        aa.DrawString("スコア".ToString, lblFont, System.Drawing.Brushes.Black, 375, 7)
+        aa.DrawString("パット".ToString, lblFont, System.Drawing.Brushes.Black, 445, 7)
 
         awkscred.Width = 6
         awkpcred.Width = 6
@@ -293,13 +298,13 @@ Partial Public Class frmGraph2
         For i = 0 To jk Step 2
             aa.DrawLine(awkwhite2, 30, 130 - i * count4, 30 + 445, 130 - i * count4)
             If min_y + i < 0 Or min_y + i > 9 Then
-                aa.DrawString((min_y + (i.ToString)), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 12, 122 - i * count4)
+                aa.DrawString((min_y + (i.ToString)), lblFont, System.Drawing.Brushes.Black, 12, 122 - i * count4)
             Else
-                aa.DrawString((min_y + (i.ToString)), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 15, 122 - i * count4)
+                aa.DrawString((min_y + (i.ToString)), lblFont, System.Drawing.Brushes.Black, 15, 122 - i * count4)
             End If
         Next
         For j = 1 To keta
-            aa.DrawString(jimei(j).ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 2 + 45 * j, 135)
+            aa.DrawString(jimei(j).ToString, lblFont, System.Drawing.Brushes.Black, 2 + 45 * j, 135)
             aa.DrawLine(awkwhite2, 30 - 10 + (j * 45), 20, 30 - 10 + (j * 45), 130)
         Next
 
@@ -315,30 +320,36 @@ Partial Public Class frmGraph2
             Next
         End If
 
-        ' Zero slots are skipped, so these boxes are only ever overwritten here, never cleared.
-        If kesug(1) <> 0 Then txtScs1.Text = kesug(1)
-        If kesug(2) <> 0 Then txtScs2.Text = kesug(2)
-        If kesug(3) <> 0 Then txtScs3.Text = kesug(3)
-        If kesug(4) <> 0 Then txtScs4.Text = kesug(4)
-        If kesug(5) <> 0 Then txtScs5.Text = kesug(5)
-        If kesug(6) <> 0 Then txtScs6.Text = kesug(6)
-        If kesug(7) <> 0 Then txtScs7.Text = kesug(7)
-        If kesug(8) <> 0 Then txtScs8.Text = kesug(8)
-        If kesug(9) <> 0 Then txtScs9.Text = kesug(9)
-        If kesug(10) <> 0 Then txtScs10.Text = kesug(10)
+        ' Zero slots are shown as empty boxes.
+        If kesug(1) <> 0 Then txtScs1.Text = kesug(1) Else txtScs1.Text = ""
+        If kesug(2) <> 0 Then txtScs2.Text = kesug(2) Else txtScs2.Text = ""
+        If kesug(3) <> 0 Then txtScs3.Text = kesug(3) Else txtScs3.Text = ""
+        If kesug(4) <> 0 Then txtScs4.Text = kesug(4) Else txtScs4.Text = ""
+        If kesug(5) <> 0 Then txtScs5.Text = kesug(5) Else txtScs5.Text = ""
+        If kesug(6) <> 0 Then txtScs6.Text = kesug(6) Else txtScs6.Text = ""
+        If kesug(7) <> 0 Then txtScs7.Text = kesug(7) Else txtScs7.Text = ""
+        If kesug(8) <> 0 Then txtScs8.Text = kesug(8) Else txtScs8.Text = ""
+        If kesug(9) <> 0 Then txtScs9.Text = kesug(9) Else txtScs9.Text = ""
+        If kesug(10) <> 0 Then txtScs10.Text = kesug(10) Else txtScs10.Text = ""
 
-        If kyug(1) <> 0 Then txtPcs1.Text = kyug(1)
-        If kyug(2) <> 0 Then txtPcs2.Text = kyug(2)
-        If kyug(3) <> 0 Then txtPcs3.Text = kyug(3)
-        If kyug(4) <> 0 Then txtPcs4.Text = kyug(4)
-        If kyug(5) <> 0 Then txtPcs5.Text = kyug(5)
-        If kyug(6) <> 0 Then txtPcs6.Text = kyug(6)
-        If kyug(7) <> 0 Then txtPcs7.Text = kyug(7)
-        If kyug(8) <> 0 Then txtPcs8.Text = kyug(8)
-        If kyug(9) <> 0 Then txtPcs9.Text = kyug(9)
-        If kyug(10) <> 0 Then txtPcs10.Text = kyug(10)
+        If kyug(1) <> 0 Then txtPcs1.Text = kyug(1) Else txtPcs1.Text = ""
+        If kyug(2) <> 0 Then txtPcs2.Text = kyug(2) Else txtPcs2.Text = ""
+        If kyug(3) <> 0 Then txtPcs3.Text = kyug(3) Else txtPcs3.Text = ""
+        If kyug(4) <> 0 Then txtPcs4.Text = kyug(4) Else txtPcs4.Text = ""
+        If kyug(5) <> 0 Then txtPcs5.Text = kyug(5) Else txtPcs5.Text = ""
+        If kyug(6) <> 0 Then txtPcs6.Text = kyug(6) Else txtPcs6.Text = ""
+        If kyug(7) <> 0 Then txtPcs7.Text = kyug(7) Else txtPcs7.Text = ""
+        If kyug(8) <> 0 Then txtPcs8.Text = kyug(8) Else txtPcs8.Text = ""
+        If kyug(9) <> 0 Then txtPcs9.Text = kyug(9) Else txtPcs9.Text = ""
+        If kyug(10) <> 0 Then txtPcs10.Text = kyug(10) Else txtPcs10.Text = ""
 
         aa.Dispose()
+        lblFont.Dispose()
+        awkscred.Dispose()
+        awkpcred.Dispose()
+        awkwhite2.Dispose()
+        scrColor1.Dispose()
+        scrColor2.Dispose()
 
         '******************************************************************************
         Dim srhsu(6) As Integer
