@@ -30,10 +30,14 @@ Partial Public Class frmGraph3
         Dim PR02 As Color = Color.FromArgb(255, 77, 77)         '赤ブラシ
         Dim sbrush2 As New SolidBrush(PR02)
 
+        Dim fnt As New System.Drawing.Font("MS UI Gothic", 9)
+
         With pbNenji
             ' The bitmap matches the control size and is not stretched, so the fixed pixel
             ' coordinates below map one to one onto the control.
+            Dim oldImg As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             .SizeMode = PictureBoxSizeMode.Normal
         End With
 
@@ -95,8 +99,8 @@ Partial Public Class frmGraph3
         g.DrawLine(bPen1, 50, 10, 50, 300)
         g.DrawLine(bPen1, 50, 300, 700, 300)
 
-        g.DrawString("平均ﾊﾟｰｾｰﾌﾞ率".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 475, 5)      '文字表示
-        g.DrawString("平均ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 610, 5)      '文字表示
+        g.DrawString("平均ﾊﾟｰｾｰﾌﾞ率".ToString, fnt, Brushes.Black, 475, 5)      '文字表示
+        g.DrawString("平均ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, fnt, Brushes.Black, 610, 5)      '文字表示
 
         ' The pens are thicker only for the legend swatches; widths go back to 3 afterwards.
         bPen2.Width = 6
@@ -119,11 +123,11 @@ Partial Public Class frmGraph3
             ' Label x is 20, 25 or 30 for three, two or one digit, so the labels end near the same
             ' x. Label y sits 5 pixels above its line.
             If ct1 * 20 >= 100 Then
-                g.DrawString(ct1 * 20 & "%".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 20, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
+                g.DrawString(ct1 * 20 & "%".ToString, fnt, Brushes.Black, 20, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
             ElseIf ct1 = 0 Then
-                g.DrawString(ct1 * 20 & "%".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 30, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
+                g.DrawString(ct1 * 20 & "%".ToString, fnt, Brushes.Black, 30, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
             Else
-                g.DrawString(ct1 * 20 & "%".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 25, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
+                g.DrawString(ct1 * 20 & "%".ToString, fnt, Brushes.Black, 25, 295 - tSeki2 * 20 * (ct - 1))      '文字表示
             End If
 
             ct1 = ct1 + 1
@@ -136,7 +140,7 @@ Partial Public Class frmGraph3
         ' covers the overlap. Assigning the heights to Integer rounds them to whole pixels.
         For tpt = 1 To 12
             If tData(tpt, 3) <> 0 Then              '年間プレイ数があれば
-                g.DrawString(tData(tpt, 0).ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 22 + tpt * 55, 310)      '文字表示
+                g.DrawString(tData(tpt, 0).ToString, fnt, Brushes.Black, 22 + tpt * 55, 310)      '文字表示
                 ' updateする点数を計算
 
                 wk3 = tSeki2 * tData(tpt, 2)
@@ -148,6 +152,12 @@ Partial Public Class frmGraph3
         Next
 
         g.Dispose()                 'リソースの解放
+        bPen1.Dispose()
+        bPen2.Dispose()
+        bPen3.Dispose()
+        sbrush1.Dispose()
+        sbrush2.Dispose()
+        fnt.Dispose()
 
         ' A box is hidden when its average is exactly 0, which covers both years without rounds
         ' and years with a 0 % rate. Its top uses the bar scale of 2.8 per percent plus 20, and
