@@ -76,7 +76,7 @@ Partial Public Class frmGraph3
         '年の一覧を作成
         sy = Val(Mid(ppData(1, 2, 1), 1, 4))
         ey = Year(Now)
-        For y = sy To ey
+        For y = sy To Math.Min(ey, sy + 11)
             fn += 1
             ng(fn, 0) = y
         Next y

@@ -46,8 +46,8 @@ Partial Public Class frmGraph3
 
         g.SmoothingMode = SmoothingMode.AntiAlias           'グラフ画像を滑らかにする
 
-        ' sYear comes from the first four characters of that date string. The years from sYear
-        ' through the current year must fit in the 12 slots of tData.
+        ' sYear comes from the first four characters of that date string. The 12 slots of tData
+        ' take the years from sYear up to the current year, at most 12 of them.
         Dim sYear As Integer = Val(Mid(ppData(1, 2, 1), 1, 4))              '開始年
         Dim eYear As Integer = Year(Now)                                    '終了年
         Dim year2 As Integer                                                '取得年
@@ -57,7 +57,7 @@ Partial Public Class frmGraph3
         Dim pct As Integer
 
         ' Slots past the current year keep year 0, which no round matches, so they stay empty.
-        For year2 = sYear To eYear
+        For year2 = sYear To Math.Min(eYear, sYear + 11)
             tpt = tpt + 1
             tData(tpt, 0) = year2
         Next

@@ -39,6 +39,7 @@ Partial Public Class frmGraph3
 
         Dim Ocol2 As System.Drawing.Color = System.Drawing.Color.FromArgb(255, 77, 77)
         Dim brush2 As New SolidBrush(Ocol2)
+        Dim fnt As New Font("MS UI Gothic", 9)
 
         Dim nnn As Integer
         Dim kkk As Integer
@@ -50,7 +51,9 @@ Partial Public Class frmGraph3
         With pbNenji
             ' Each call draws on a fresh blank bitmap the size of the box, so nothing from a
             ' previous chart stays.
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height) 'PictureBox上に描画する新規画像を作成
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             ' Normal mode shows the image unscaled from the top-left, so the pixel coordinates
             ' below land as written.
             .SizeMode = PictureBoxSizeMode.Normal
@@ -63,8 +66,8 @@ Partial Public Class frmGraph3
         Dim NenIn2 As Integer = Year(Now)
 
         ' nnn starts at 0, so slot 1 holds NenIn1 and each following slot holds the next year, up
-        ' to the current one.
-        For xxx = NenIn1 To NenIn2
+        ' to the current one or until slot BarKan is filled.
+        For xxx = NenIn1 To Math.Min(NenIn2, NenIn1 + BarKan - 1)
             nnn += 1
             Kazu(nnn, 0) = xxx
         Next
@@ -107,8 +110,8 @@ Partial Public Class frmGraph3
         g.DrawLine(pen, 50, 10, 50, 300)
         g.DrawLine(pen, 50, 300, 700, 300)
 
-        g.DrawString("平均ﾊﾟｰｵﾝ率".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 475, 5)
-        g.DrawString("平均ﾎﾞｷﾞｰｵﾝ率".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 610, 5)
+        g.DrawString("平均ﾊﾟｰｵﾝ率".ToString(), fnt, Brushes.Black, 475, 5)
+        g.DrawString("平均ﾎﾞｷﾞｰｵﾝ率".ToString(), fnt, Brushes.Black, 610, 5)
 
         ' The legend swatches are drawn 6 px thick, and both pens go back to 3 afterward.
         hen2.Width = 6
@@ -127,11 +130,11 @@ Partial Public Class frmGraph3
             ' Label x shifts with text width: 100% starts at 20, 0% at 30 and the two-digit labels
             ' at 25, so their right ends roughly line up.
             If 100 <= kkk * 20 Then
-                g.DrawString(kkk * 20 & "%".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 20, 295 - Bairitu * 20 * (nnn - 1))
+                g.DrawString(kkk * 20 & "%".ToString(), fnt, Brushes.Black, 20, 295 - Bairitu * 20 * (nnn - 1))
             ElseIf kkk = 0 Then
-                g.DrawString(kkk * 20 & "%".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 30, 295 - Bairitu * 20 * (nnn - 1))
+                g.DrawString(kkk * 20 & "%".ToString(), fnt, Brushes.Black, 30, 295 - Bairitu * 20 * (nnn - 1))
             Else
-                g.DrawString(kkk * 20 & "%".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 25, 295 - Bairitu * 20 * (nnn - 1))
+                g.DrawString(kkk * 20 & "%".ToString(), fnt, Brushes.Black, 25, 295 - Bairitu * 20 * (nnn - 1))
             End If
         Next
 
@@ -140,7 +143,7 @@ Partial Public Class frmGraph3
         ' covers that strip. For slot 1, bogey-on covers 85–105 and par-on covers 75–95.
         For xxx = 1 To 12
             If Kazu(xxx, 3) <> 0 Then
-                g.DrawString(Kazu(xxx, 0).ToString(), New Font("MS UI Gothic", 9), Brushes.Black, 22 + xxx * 55, 310)
+                g.DrawString(Kazu(xxx, 0).ToString(), fnt, Brushes.Black, 22 + xxx * 55, 310)
                 ' Height rounds to whole pixels. The rectangle starts at 300 - height so the bar
                 ' rises from the baseline.
                 Val2 = CInt(Bairitu * Kazu(xxx, 2))
@@ -152,6 +155,12 @@ Partial Public Class frmGraph3
 
         ' Drawing is finished here, and the bitmap stays as pbNenji.Image.
         g.Dispose()
+        pen.Dispose()
+        hen2.Dispose()
+        hen3.Dispose()
+        brush.Dispose()
+        brush2.Dispose()
+        fnt.Dispose()
 
         ' A zero average hides the box, including a slot whose players averaged exactly 0. Top is
         ' 320 - 2.8 × value, so 45% gives 194. Left steps by 55 from 75 (= 20 + 55 × 1), matching
