@@ -10,6 +10,7 @@ Partial Public Class frmGraph3
         Dim p As Single, goukei As Integer
         Dim pen As System.Drawing.Pen, pen2 As System.Drawing.Pen, pen3 As System.Drawing.Pen
         Dim jj As System.Drawing.Graphics
+        Dim fnt As New System.Drawing.Font("MS UI Gothic", 9)
         ' patto rows 1 to 12 are months; column 1 sums scores, column 2 sums putts, column 3
         ' counts rounds. Row and column 0 are never used.
         Dim ic, patto(12, 3) As Single, c1, c2, c3 As Color
@@ -33,6 +34,7 @@ Partial Public Class frmGraph3
         With pbGetuji
             ' SizeMode Normal keeps the bitmap unscaled, so the fixed pixel coordinates below land
             ' exactly where drawn.
+            If .Image IsNot Nothing Then .Image.Dispose()
             .Image = New Bitmap(.Size.Width, .Size.Height)
             .SizeMode = PictureBoxSizeMode.Normal
         End With
@@ -90,8 +92,8 @@ Partial Public Class frmGraph3
         jj.DrawLine(pen, 50, 10, 50, 300)
         jj.DrawLine(pen, 50, 300, 700, 300)
 
-        jj.DrawString("平均スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 630, 5)
-        jj.DrawString("平均パット".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 630, 25)
+        jj.DrawString("平均スコア".ToString, fnt, Brushes.Black, 630, 5)
+        jj.DrawString("平均パット".ToString, fnt, Brushes.Black, 630, 25)
         pen2.Width = 6 : pen3.Width = 6
         jj.DrawLine(pen2, 595, 10, 625, 10)
         jj.DrawLine(pen3, 595, 30, 625, 30)
@@ -106,9 +108,9 @@ Partial Public Class frmGraph3
             ic = ic + 1
             jj.DrawLine(pen, 50, 300 - nn * 10 * (ic - 1) * 2, 700, 300 - nn * 10 * (ic - 1) * 2)
             If 100 <= i * 10 Then
-                jj.DrawString(i * 10.ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 25, 295 - nn * 10 * (ic - 1) * 2)
+                jj.DrawString(i * 10.ToString, fnt, Brushes.Black, 25, 295 - nn * 10 * (ic - 1) * 2)
             Else
-                jj.DrawString(i * 10.ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 30, 295 - nn * 10 * (ic - 1) * 2)
+                jj.DrawString(i * 10.ToString, fnt, Brushes.Black, 30, 295 - nn * 10 * (ic - 1) * 2)
             End If
 
         Next
@@ -119,7 +121,7 @@ Partial Public Class frmGraph3
         ' px.
         For i = 1 To 12
 
-            jj.DrawString(i & "月".ToString, New System.Drawing.Font("MS UI Gothic", 9), Brushes.Black, 25 + i * 54, 310)
+            jj.DrawString(i & "月".ToString, fnt, Brushes.Black, 25 + i * 54, 310)
 
             If patto(i, 3) <> 0 Then
 
@@ -137,6 +139,7 @@ Partial Public Class frmGraph3
         Next
 
         jj.Dispose()
+        fnt.Dispose() : pen.Dispose() : pen2.Dispose() : pen3.Dispose() : brs.Dispose() : brs2.Dispose()
 
         ' A zero average, which includes a month with no rounds, hides the box so a value from an
         ' earlier call is not left showing. Score labels sit at Left 21+54*month.
