@@ -19,9 +19,11 @@ Partial Public Class frmGraph3
         Dim bs1 As New SolidBrush(cb1)
         Dim cb2 As Color = Color.FromArgb(255, 77, 77)
         Dim bs2 As New SolidBrush(cb2)
+        Dim fnt As New Font("MS UI Gothic", 9)
         '---------------------↑色指定--------------------------------
         '※色については16進数だと関数のオーバーロードでなくなるためエラーに
         '---------------------------------
+        If pbGetuji.Image IsNot Nothing Then pbGetuji.Image.Dispose()
         pbGetuji.Image = New Bitmap(pbGetuji.Size.Width, pbGetuji.Size.Height) 'サイズの設定
         ' Normal mode shows the bitmap at 1:1, so the pixel coordinates below map straight onto
         ' the box.
@@ -81,8 +83,8 @@ Partial Public Class frmGraph3
         h = 280 / m
         g.DrawLine(pm1, 50, 10, 50, 280 + 20)              '(x1,y1)と(x2,y2)を結ぶ直線
         g.DrawLine(pm1, 50, 280 + 20, 700, 280 + 20)
-        g.DrawString("平均ﾊﾟｰｾｰﾌﾞ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 475, 5)    '目盛り値
-        g.DrawString("平均ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 610, 5)    '目盛り値
+        g.DrawString("平均ﾊﾟｰｾｰﾌﾞ率".ToString, fnt, Brushes.Black, 475, 5)    '目盛り値
+        g.DrawString("平均ﾎﾞｷﾞｰｾｰﾌﾞ率".ToString, fnt, Brushes.Black, 610, 5)    '目盛り値
         ' The legend swatches are drawn at width 6, then the pens go back to 3.
         pn1.Width = 6
         pn2.Width = 6
@@ -101,18 +103,18 @@ Partial Public Class frmGraph3
             ' "100%" starts at x=20, "0%" at 30 and two-digit labels at 25, so labels of different
             ' widths end near the axis at x=50.
             If k * 20 >= 100 Then
-                g.DrawString((k * 20) & "%".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 20, 295 - (h * 20) * (i - 1))    '目盛り値
+                g.DrawString((k * 20) & "%".ToString, fnt, Brushes.Black, 20, 295 - (h * 20) * (i - 1))    '目盛り値
             ElseIf k = 0 Then
-                g.DrawString((k * 20) & "%".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 30, 295 - (h * 20) * (i - 1))    '目盛り値
+                g.DrawString((k * 20) & "%".ToString, fnt, Brushes.Black, 30, 295 - (h * 20) * (i - 1))    '目盛り値
             Else
-                g.DrawString((k * 20) & "%".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 25, 295 - (h * 20) * (i - 1))    '目盛り値
+                g.DrawString((k * 20) & "%".ToString, fnt, Brushes.Black, 25, 295 - (h * 20) * (i - 1))    '目盛り値
             End If
         Next
 
 
         For i = 1 To 12
             ' Months are 54 px apart, and month i's label starts at 25 + 54i.
-            g.DrawString(i & "月".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 25 + i * 54, 300 + 10)    '目盛り値
+            g.DrawString(i & "月".ToString, fnt, Brushes.Black, 25 + i * 54, 300 + 10)    '目盛り値
 
             ' Bars are drawn only for months that have at least one round.
             If au(i, 3) <> 0 Then
@@ -131,6 +133,7 @@ Partial Public Class frmGraph3
         Next
         ' The value boxes below are controls and do not draw through g.
         g.Dispose()
+        pm1.Dispose() : pn1.Dispose() : pn2.Dispose() : bs1.Dispose() : bs2.Dispose() : fnt.Dispose()
 
         ' A box is hidden when its average is 0, whether the month had no rounds or only 0%
         ' rounds. Each box's Top is 320 - 2.8 × value, 20 px below its bar top.
