@@ -16,6 +16,7 @@ Partial Public Class frmGraph3
 		Dim myBrush1, myBrush2 As SolidBrush
 		Dim myColor1, myColor2, myColorC As Color
 		Dim graphObj As Graphics
+		Dim font1 As Font
 		Dim graphYmax As Integer
 		Dim graphYmV As Single
 		
@@ -30,6 +31,7 @@ Partial Public Class frmGraph3
 		myColorC = Color.FromArgb(100, 100, 255)
 		pen2 = New Pen(myColorC, 3)
 		penP = New Pen(Color.FromArgb(255, 100, 100), 3)
+		font1 = New Font("MS UI Gothic", 9)
 		
 		'グラフ用のブラシ
 		
@@ -40,7 +42,9 @@ Partial Public Class frmGraph3
 		myBrush2 = New SolidBrush(myColor2)
 		
 		With pbGetuji
+			Dim oldImage As Image = .Image
 			.Image = New Bitmap(.Size.Width, .Size.Height)
+			If oldImage IsNot Nothing Then oldImage.Dispose()
 			.SizeMode = PictureBoxSizeMode.Normal
 			graphObj = Graphics.FromImage(.Image)
 		End With
@@ -90,8 +94,8 @@ Partial Public Class frmGraph3
 		
 		graphObj.DrawLine(pen1, 50, 10, 50, 300)
 		graphObj.DrawLine(pen1, 50, 300, 700, 300)
-		graphObj.DrawString(("平均ﾊﾟｰｵﾝ率").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 475, 5)
-		graphObj.DrawString(("平均ﾎﾞｷﾞｰｵﾝ率").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 610, 5)
+		graphObj.DrawString(("平均ﾊﾟｰｵﾝ率").ToString, font1, Brushes.Black, 475, 5)
+		graphObj.DrawString(("平均ﾎﾞｷﾞｰｵﾝ率").ToString, font1, Brushes.Black, 610, 5)
 		
 		' The legend swatches are drawn 6 wide, then the pens go back to 3.
 		pen2.Width = 6
@@ -108,16 +112,16 @@ Partial Public Class frmGraph3
 			i = i + 1
 			graphObj.DrawLine(pen1, 50, 300 - (graphYmV * 20 * (i - 1)), 700, 300 - (graphYmV * 20 * (i - 1)))
 			If 100 <= j * 20 Then
-				graphObj.DrawString((j * 20 & "%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 20, 295 - (graphYmV * 20 * (i - 1)))
+				graphObj.DrawString((j * 20 & "%").ToString, font1, Brushes.Black, 20, 295 - (graphYmV * 20 * (i - 1)))
 			ElseIf j = 0 Then 
-				graphObj.DrawString((j * 20 & "%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 30, 295 - (graphYmV * 20 * (i - 1)))
+				graphObj.DrawString((j * 20 & "%").ToString, font1, Brushes.Black, 30, 295 - (graphYmV * 20 * (i - 1)))
 			Else
-				graphObj.DrawString((j * 20 & "%").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 25, 295 - (graphYmV * 20 * (i - 1)))
+				graphObj.DrawString((j * 20 & "%").ToString, font1, Brushes.Black, 25, 295 - (graphYmV * 20 * (i - 1)))
 			End If
 		Next j
 		
 		For i = 1 To 12
-			graphObj.DrawString((i & "月").ToString, New Font("MS UI Gothic", 9), Brushes.Black, 25 + i * 54, 310)
+			graphObj.DrawString((i & "月").ToString, font1, Brushes.Black, 25 + i * 54, 310)
 			If tukihyou(i, 3) <> 0 Then
 				' Each month takes 54 pixels. The bogey-on bar starts at 30 + 54i and the par-on
 				' bar at 20 + 54i, both 20 wide, so they overlap by 10 and the par-on bar, drawn
@@ -128,8 +132,14 @@ Partial Public Class frmGraph3
 				graphObj.FillRectangle(myBrush1, 20 + (i * 54), 300 - j, 20, j)
 			End If
 		Next 
-		' Only the Graphics is released; the drawing stays in pbGetuji.Image.
+		' The Graphics and drawing tools are released; the drawing stays in pbGetuji.Image.
 		graphObj.Dispose()
+		font1.Dispose()
+		pen1.Dispose()
+		pen2.Dispose()
+		penP.Dispose()
+		myBrush1.Dispose()
+		myBrush2.Dispose()
 		
 		' The box Top uses the same 2.8 scale, so it moves with the bar height. A month whose
 		' average is 0 hides its box even when rounds were played.
