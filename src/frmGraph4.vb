@@ -36,6 +36,7 @@ Public Class frmGraph4
         Dim arSco(10) As Integer
         Dim arHs(10) As Integer
         Dim penHP As New Pen(System.Drawing.Color.Black, 1)
+        Dim fntLbl As New Font("MS UI Gothic", 9)
         Dim pt As Single
 
         penHP.DashStyle = Drawing2D.DashStyle.Dot
@@ -49,7 +50,9 @@ Public Class frmGraph4
 
         '描画先とするImageオブジェクトを作成する
         With pbGraph4
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Size.Width, .Size.Height)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             .SizeMode = PictureBoxSizeMode.Normal
 
             'ImageオブジェクトのGraphicsオブジェクトを作成する
@@ -101,7 +104,8 @@ Public Class frmGraph4
             ' rounds. For example, 2 wins in 3 gives 0.6666667, shown as 6割6分6厘, and 0.5 gives
             ' only 5割.
             Win = Mid(syori, 3, 1)
-            If Win <> "" Then Win = Win & "割"
+            If Win = "" Then Win = "0"
+            Win = Win & "割"
             Lose = Mid(syori, 4, 1)
             If Lose <> "" Then Lose = Lose & "分"
             Rin = Mid(syori, 5, 1)
@@ -192,8 +196,8 @@ Public Class frmGraph4
 
         grap.DrawLine(Pens.Black, 50, 20, 50, 250)
         grap.DrawLine(Pens.Black, 50, 250, 610, 250)
-        grap.DrawString("あなた".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 420, 3)
-        grap.DrawString(doMei.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 520, 3)
+        grap.DrawString("あなた".ToString, fntLbl, Brushes.Black, 420, 3)
+        grap.DrawString(doMei.ToString, fntLbl, Brushes.Black, 520, 3)
         ' The legend swatches are drawn at width 6, then the pens go back to 3 for the plot lines.
         ' Blue is the player and red is the partner.
         penWin.Width = 6
@@ -207,15 +211,15 @@ Public Class frmGraph4
             grap.DrawLine(penHP, 50, 250 - (nn * yAtai), 610, 250 - (nn * yAtai))
             ' Three-digit labels start 7 px further left so they stay clear of the axis.
             If nn + minData >= 100 Then
-                grap.DrawString(minData + nn.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 23, 242 - (nn * yAtai))
+                grap.DrawString(minData + nn.ToString, fntLbl, Brushes.Black, 23, 242 - (nn * yAtai))
             Else
-                grap.DrawString(minData + nn.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 30, 242 - (nn * yAtai))
+                grap.DrawString(minData + nn.ToString, fntLbl, Brushes.Black, 30, 242 - (nn * yAtai))
             End If
         Next nn
         For l = 1 To max
             ' Round l sits at x = 48 + 53*l, so round 1 is at 101 and round 10 at 578.
             grap.DrawLine(penHP, 48 + (53 * l), 20, 48 + (53 * l), 250)
-            grap.DrawString(SyoMm(l).ToString, New Font("MS UI Gothic", 9), Brushes.Black, 85 + ((l - 1) * 53), 255)
+            grap.DrawString(SyoMm(l).ToString, fntLbl, Brushes.Black, 85 + ((l - 1) * 53), 255)
         Next l
         ' With one point there is no segment to join, so a 4 px stub is drawn around x=101.
         If retu = 1 Then
@@ -357,6 +361,10 @@ Public Class frmGraph4
             hs10.BackColor = Color.White
         End If
 
+        penHP.Dispose()
+        penWin.Dispose()
+        penLose.Dispose()
+        fntLbl.Dispose()
         grap.Dispose()
     End Sub
 
