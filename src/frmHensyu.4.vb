@@ -197,6 +197,10 @@ Partial Public Class frmHensyu
         course2.Text = ""
         course3.Text = ""
 
+        For i = 0 To 10
+            green_mei(i) = ""
+        Next i
+
         pct = 0
         For i = 1 To clubct
             flg = False
