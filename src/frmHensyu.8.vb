@@ -16,6 +16,7 @@ Partial Public Class frmHensyu
         Dim rw As Integer           '行変数
         Dim i, j, k, l As Integer   '汎用変数
         ' The +1 turns the grid row into the 1-based slot used by dohanNo and iDohanDel.
+        If dgvDohan.CurrentCell Is Nothing Then Exit Sub
         Yrow = dgvDohan.CurrentCell.RowIndex + 1     '行カウント +1付加
         'メッセージボックス表示
         rsl = MessageBox.Show(dgvDohan.Item(0, Yrow - 1).Value & msg, title, btn, MessageBoxIcon.Exclamation)
@@ -120,7 +121,6 @@ Partial Public Class frmHensyu
             '**************************************************************
             If ccData(i, 1, 0) = cboClub.Text Then
                 '*****************************ティー数カウント*************************************
-                saveNo = saveNo + 1
                 ' When several rows match the course, the rate shown comes from the last one.
                 txtrate.Text = ccData(i, 2, 0)
                 ' A tee name is added only if it is not already among the names kept for this
@@ -133,6 +133,7 @@ Partial Public Class frmHensyu
                     End If
                 Next j
                 If flg = False Then
+                    saveNo = saveNo + 1
                     tee_mei(saveNo) = ccData(i, 2, 1)
                     cboTee.Items.Add(ccData(i, 2, 1))
                 End If
