@@ -5,8 +5,8 @@ Public Class frmMain
         Dim i As Integer
 
         '挑戦項目の各データタイプ設定
-        DataGridView1.Columns(0).ValueType = System.Type.GetType("system.int32")
-        DataGridView1.Columns(1).ValueType = System.Type.GetType("system.datetime")
+        DataGridView1.Columns(0).ValueType = System.Type.GetType("System.Int32")
+        DataGridView1.Columns(1).ValueType = System.Type.GetType("System.DateTime")
 
         'データ
         FileRead()
@@ -231,7 +231,7 @@ Public Class frmMain
         sakujo1 = Val(DataGridView1.Item(0, crrentrow).Value)
         ' The confirmation text is built from the row whose id is in sakujo1. ScoreSakujo runs
         ' only when Yes is chosen.
-        If ppData(crrentrow + 1, 1, 1) <> "" Then
+        If ppData(sakujo1, 1, 1) <> "" Then
             Dim result As DialogResult = MessageBox.Show(ppData(sakujo1, 2, 1) & " の " & ppData(sakujo1, 4, 1) & " " & strMsg, strTtl, bButton, MessageBoxIcon.Exclamation)
             '選んだボタンがYesなら（"はい(Y)"ボタンからの処理）
             If result = DialogResult.Yes Then
@@ -469,6 +469,8 @@ Public Class frmMain
                     DataGridView1.Rows.Clear()
                     MainHyoji()
                     totalHyoji()
+                Else
+                    DataGridView1.Rows.Clear()
                 End If
 
                 reader.Close()
