@@ -51,14 +51,15 @@ Public Class frmOption
         End If
 
         CsGekiSco = CInt(nudSco.Value)
+        CsGekiScoChk = Me.cbSco.Checked
         If Me.rbScore.Checked = True And Me.rbPar.Checked = False Then
             pkOp = 0
         Else
             pkOp = 1
         End If
 
-        ' This runs after jun, CsGekiSco and pkOp are updated, so the new values are the ones
-        ' saved.
+        ' This runs after jun, CsGekiSco, CsGekiScoChk and pkOp are updated, so the new values are
+        ' the ones saved.
         Call WriteSettei()
 
         Me.Close()
@@ -66,14 +67,12 @@ Public Class frmOption
     End Sub
 
     ''' <summary>
-    ''' CsGekiScoChk is set here as soon as the box changes, not in btnOk_Click.
+    ''' CsGekiScoChk is set in btnOk_Click, not here when the box changes.
     ''' </summary>
     Private Sub cbSco_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSco.CheckedChanged
         If Me.cbSco.Checked = True Then
-            CsGekiScoChk = True
             nudSco.Enabled = True
         Else
-            CsGekiScoChk = False
             nudSco.Enabled = False
         End If
     End Sub
