@@ -185,9 +185,9 @@ Public Class frmSaisin
             End If
         Next
 
-        ' Rounds to the nearest ten, half to even: 94 gives 90 and 96 gives 100, so the top line
-        ' can sit below the highest point.
-        minus = CDbl(minus / 10)
+        ' Rounds up to the next ten: 94 gives 100 and 90 stays 90, so the top line sits at or
+        ' above the highest point.
+        minus = CDbl(Math.Ceiling(minus / 10))
 
         minus = minus * 10
 
@@ -196,10 +196,11 @@ Public Class frmSaisin
         ' The plot is 360 px tall (y 400 to 40); a top of 100 gives 3.6 px per stroke.
         spinc = CDbl(360 / maxscore)
 
-        g.DrawString("最新スコア".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 330, 7)
-        g.DrawString("Aveスコア".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 430, 7)
-        g.DrawString("パーペース".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 530, 7)
-        g.DrawString("ボギーペース".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 630, 7)
+        Dim fnt As New Font("MS UI Gothic", 9)
+        g.DrawString("最新スコア".ToString, fnt, Brushes.Black, 330, 7)
+        g.DrawString("Aveスコア".ToString, fnt, Brushes.Black, 430, 7)
+        g.DrawString("パーペース".ToString, fnt, Brushes.Black, 530, 7)
+        g.DrawString("ボギーペース".ToString, fnt, Brushes.Black, 630, 7)
 
         pen.Width = 6
         pen1.Width = 6
@@ -216,24 +217,24 @@ Public Class frmSaisin
         pen22.Width = 2
         pen2.Width = 2
 
-        g.DrawString("スコア".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 7, 12)
+        g.DrawString("スコア".ToString, fnt, Brushes.Black, 7, 12)
 
-        g.DrawString("ホール".ToString, New Font("MS UI Gothic", 9), Brushes.Black, 680, 423)
+        g.DrawString("ホール".ToString, fnt, Brushes.Black, 680, 423)
 
         For sp = 0 To maxscore Step 10
             g.DrawLine(pen3, 35, 400 - sp * spinc, 690, 400 - sp * spinc)
             ' Three-digit labels start 3 px further left.
             If sp < 0 Or sp > 90 Then
-                g.DrawString(sp.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 12, 392 - sp * spinc)
+                g.DrawString(sp.ToString, fnt, Brushes.Black, 12, 392 - sp * spinc)
             Else
-                g.DrawString(sp.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 15, 392 - sp * spinc)
+                g.DrawString(sp.ToString, fnt, Brushes.Black, 15, 392 - sp * spinc)
             End If
         Next sp
         g.DrawLine(pen3, 35, 400, 600, 400)
         For sp = 1 To 18
             ' Hole n sits at x = 20 + 37n: hole 1 at 57, hole 18 at 686.
             g.DrawLine(pen3, 20 + sp * 37, 40, 20 + sp * 37, 400)
-            g.DrawString(sp.ToString, New Font("MS UI Gothic", 9), Brushes.Black, 16 + sp * 37, 410)
+            g.DrawString(sp.ToString, fnt, Brushes.Black, 16 + sp * 37, 410)
         Next sp
         For sp = 1 To 17
             g.DrawLine(pen22, 20 + sp * 37, 400 - ccprotok(sp) * spinc, 20 + (sp + 1) * 37, 400 - ccprotok(sp + 1) * spinc)
@@ -250,5 +251,13 @@ Public Class frmSaisin
         Next sp
 
         g.Dispose()
+        fnt.Dispose()
+        pen.Dispose()
+        pen1.Dispose()
+        pen2.Dispose()
+        pen3.Dispose()
+        pen22.Dispose()
+        spb.Dispose()
+        sparb.Dispose()
     End Sub
 End Class
