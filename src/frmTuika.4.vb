@@ -166,6 +166,10 @@ Partial Public Class frmTuika
         course2.Text = ""
         course3.Text = ""
 
+        For i = 0 To 10
+            green_mei(i) = ""
+        Next i
+
         k = 0
         For i = 1 To clubct
             shozoku = False
