@@ -14,6 +14,7 @@ Partial Public Class frmTuika
         Dim sant As String = "さん" & "　" & "を削除しようとしています。よろしいですか？"
         MeBox2 = "同伴者削除"
         MeBox3 = MessageBoxButtons.YesNo
+        If dgvDohan.CurrentCell Is Nothing Then Exit Sub
         n_r = dgvDohan.CurrentCell.RowIndex + 1
         DoCheAns = MessageBox.Show(dgvDohan.Item(0, n_r - 1).Value & sant, MeBox2, MeBox3, MessageBoxIcon.Warning)
         If DoCheAns = Windows.Forms.DialogResult.Yes Then
@@ -87,7 +88,6 @@ Partial Public Class frmTuika
 		For n = 1 To clubct
 			find = False
 			If ccData(n, 1, 0) = cboClub.Text Then
-				ba = ba + 1
 				' When several rows match, the rating from the last one stays.
 				Me.txtRate.Text = ccData(n, 2, 0)
 				For hfa = 1 To ba '再追
@@ -99,6 +99,7 @@ Partial Public Class frmTuika
 
                 ' Only tees not already listed for this club are added.
                 If find = False Then '再追
+                    ba = ba + 1
                     tee_mei(ba) = ccData(n, 2, 1)
                     cboTee.Items.Add(ccData(n, 2, 1))
                 End If
