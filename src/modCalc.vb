@@ -147,6 +147,9 @@ Module modCalc
         poco = 0
         boco = 0
         tboco = 0
+        For i = 1 To 4
+            ritu(i) = 0
+        Next i
 
         boco = 0
 
