@@ -130,6 +130,19 @@ Public Class AnalysisTests
     End Sub
 
     <Fact>
+    Public Sub YearlyAnalysisOfRoundsMoreThanTwelveYearsBackFillsTheFirstTwelveYears()
+        Kidou("basic")
+        ppData(1, 2, 1) = (Year(Now) - 15) & "/04/14"
+        F.frmMain.tsbGraph3.PerformClick()
+        Dim g = F.frmGraph3
+        Assert.Equal("1", g.ps1.Text)
+        g.rbnNen2.Checked = True
+        Assert.True(g.sv1.Visible)
+        g.RadioButton1.Checked = True
+        Assert.True(g.sv1.Visible)
+    End Sub
+
+    <Fact>
     Public Sub MatchRecordAndHeadToHeadAgree()
         Kidou("basic")
         ' 鈴木's FRONT9 + BACK9 (73) beats the 77; with EXTRA9 it would not.

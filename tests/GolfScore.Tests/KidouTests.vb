@@ -59,6 +59,19 @@ Public Class KidouTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyOrCutOffPasteListsOnlyWholeCourses()
+        Data("basic")
+        F.frmMain.Show()
+        F.frmDataimport.Show()
+        F.frmDataimport.import.PerformClick()
+        Assert.Equal(0, F.frmDataimport2.dgvCourse.Rows.Count)
+        F.frmDataimport2.Close()
+        F.frmDataimport.gdata.Text = String.Join(vbCrLf, IO.File.ReadAllLines(Sample("paste_import.txt")).Take(12))
+        F.frmDataimport.import.PerformClick()
+        Assert.Equal(1, F.frmDataimport2.dgvCourse.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub CourseInformationShowsBothHalvesAndTheirTotals()
         Data("basic")
         F.frmMain.Show()

@@ -50,6 +50,36 @@ Public Class RoundTests
     End Sub
 
     <Fact>
+    Public Sub SwitchingTheTeeListsTheNewTeesGreen()
+        Data("courses")
+        F.frmMain.Show()
+        F.frmMain.tsbToroku.PerformClick()
+        Dim t = F.frmTuika
+        t.cboClub.SelectedIndex = 0
+        t.cboTee.SelectedIndex = 0
+        t.cboTee.SelectedIndex = 1
+        Assert.Equal({"ベント"}, t.cboGreen.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub DeletingACompanionFromAnEmptyListDoesNothing()
+        Data("basic")
+        F.frmMain.Show()
+        F.frmMain.tsbToroku.PerformClick()
+        F.frmTuika.TabControl1.SelectedTab = F.frmTuika.TabPage2
+        F.frmTuika.btnDClear.PerformClick()
+        Erabu(2)
+        F.frmMain.tsbEdit.PerformClick()
+        Dim h = F.frmHensyu
+        h.TabControl1.SelectedTab = h.TabPage2
+        h.dgvDohan.CurrentCell = h.dgvDohan.Item(0, 0)
+        Kotae(DialogResult.Yes)
+        h.btnDClear.PerformClick()
+        h.btnDClear.PerformClick()
+        Assert.Equal(0, h.dgvDohan.Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub EditingTheWorstRoundFromTheMenuUpdatesListAndSummary()
         Data("basic")
         F.frmMain.Show()
@@ -178,5 +208,20 @@ Public Class RoundTests
         Assert.Equal("44", dData(1, 5))
         Assert.True(save)
         F.frmMain.popupSave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub RenamingACompanionToAListedNameThenEditingTheListWritesTheShownRounds()
+        Data("basic")
+        F.frmMain.Show()
+        F.frmMain.popupDohan.PerformClick()
+        Dim d = F.frmDohan
+        d.lbDohan.SelectedIndex = 1
+        d.txtName.Text = "山田"
+        d.btnKosinName.PerformClick()
+        d.dgvGohan.Item(3, 0).Value = "44"
+        d.btnKosinList.PerformClick()
+        Assert.Equal("44", dData(1, 5))
+        Assert.Equal("50", dData(2, 5))
     End Sub
 End Class
