@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-''' <summary>Issue 5: the general, per-course, yearly, match record and challenge windows.</summary>
+''' <summary>The general, per-course, yearly, match record and challenge windows.</summary>
 Public Class AnalysisTests
 
     Private Sub Kidou(ByVal folder As String)

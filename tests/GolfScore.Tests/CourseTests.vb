@@ -1,4 +1,4 @@
-''' <summary>Issue 4: entering, updating and deleting courses, and the course information view.</summary>
+''' <summary>Entering, updating and deleting courses, and the course information view.</summary>
 Public Class CourseTests
 
     Private Function Club() As frmClub

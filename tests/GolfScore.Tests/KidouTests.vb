@@ -1,4 +1,4 @@
-''' <summary>Issue 2: the program starts, saves, imports pasted courses, shows course information.</summary>
+''' <summary>The program starts, saves, imports pasted courses, shows course information.</summary>
 Public Class KidouTests
 
     <Fact>

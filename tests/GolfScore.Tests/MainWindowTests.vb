@@ -1,4 +1,4 @@
-''' <summary>Issue 6: save menu, options, keyword and score search, export and import.</summary>
+''' <summary>Save menu, options, keyword and score search, export and import.</summary>
 Public Class MainWindowTests
 
     Private Function Rows() As List(Of DataGridViewRow)

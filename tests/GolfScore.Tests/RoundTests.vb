@@ -1,4 +1,4 @@
-''' <summary>Issue 3: adding, editing and deleting a round, and the companion list.</summary>
+''' <summary>Adding, editing and deleting a round, and the companion list.</summary>
 Public Class RoundTests
 
     Private Shared ReadOnly Scores As Object() = {5, 4, 4, 5, 5, 4, 3, 5, 4, 4, 5, 3, 4, 5, 4, 3, 5, 4}
