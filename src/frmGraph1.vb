@@ -30,7 +30,7 @@ Partial Public Class frmGraph1
         Dim red As Color = Color.FromArgb(255, 100, 100)
         Dim blue As Color = Color.FromArgb(100, 100, 255)
 
-        Dim william As Integer
+        Dim slot As Integer
 
         ' Both arrays hold y pixels: x1Scosho holds the score line and y1Scosho the running
         ' average line.
@@ -99,21 +99,21 @@ Partial Public Class frmGraph1
             btnRight.Enabled = False
             xOne = playct
         Else
-            william = 0
+            slot = 0
 
 
             ' The window is always ten rounds wide, ending at playct + atai. At atai 0 it shows
             ' the latest ten; each step to -1 moves one round older.
             For i As Integer = playct - (9 - atai) To playct + atai
 
-                william = william + 1
+                slot = slot + 1
 
-                scosho(william) = s1(i)
-                scoave(william) = s2(i)
+                scosho(slot) = s1(i)
+                scoave(slot) = s2(i)
 
-                x1Scosho(william) = 330 - (mome1 * (s1(i) - Minsuu) / 10)
-                y1Scosho(william) = 330 - (mome1 * (s2(i) - Minsuu) / 10)
-                label(william) = Mid(ppData(i, 2, 1), 6, 5)
+                x1Scosho(slot) = 330 - (mome1 * (s1(i) - Minsuu) / 10)
+                y1Scosho(slot) = 330 - (mome1 * (s2(i) - Minsuu) / 10)
+                label(slot) = Mid(ppData(i, 2, 1), 6, 5)
 
             Next i
 
