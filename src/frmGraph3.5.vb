@@ -79,7 +79,7 @@ Partial Public Class frmGraph3
             Call syosai()
             Call CalcSaveOn()
             ' All 12 year slots are matched, as in Nenji1 and Nenji2.
-            For xxx = 1 To 12
+            For xxx = 1 To BarKan
                 ' CInt throws if these four characters are not a number, unlike Val above.
                 Wnen1 = CInt(Mid(pData(2, 1), 1, 4))
                 If Wnen1 = Kazu(xxx, 0) Then
@@ -141,7 +141,7 @@ Partial Public Class frmGraph3
         ' Slots are 55 px apart. The bogey-on bar spans 30 + 55x to 50 + 55x and the par-on bar
         ' spans 20 + 55x to 40 + 55x. They overlap by 10 px, and par-on is filled second, so it
         ' covers that strip. For slot 1, bogey-on covers 85–105 and par-on covers 75–95.
-        For xxx = 1 To 12
+        For xxx = 1 To BarKan
             If Kazu(xxx, 3) <> 0 Then
                 g.DrawString(Kazu(xxx, 0).ToString(), fnt, Brushes.Black, 22 + xxx * 55, 310)
                 ' Height rounds to whole pixels. The rectangle starts at 300 - height so the bar
