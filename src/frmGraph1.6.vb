@@ -114,7 +114,7 @@ Partial Public Class frmGraph1
         y = 120 / sa
         yy = max - min
 
-        g.DrawString("天気別平均スコア".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 5, 5)
+        g.DrawString("天気別平均スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 5, 5)
         '縦軸目盛り線
         For j = 0 To yy Step 20
             g.DrawLine(penWhite, 30, 180 - j * y, 320, 180 - j * y)
@@ -122,9 +122,9 @@ Partial Public Class frmGraph1
                 ' Integer plus String makes VB add numerically, so the label reads 60, 80, 100
                 ' rather than joined text; three-digit labels start at x 0 to keep the right edges
                 ' aligned.
-                g.DrawString(CStr(min + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 5, 170 - j * y)
+                g.DrawString(CStr(min + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 5, 170 - j * y)
             Else
-                g.DrawString(CStr(min + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 0, 170 - j * y)
+                g.DrawString(CStr(min + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 0, 170 - j * y)
             End If
         Next j
 
@@ -136,7 +136,7 @@ Partial Public Class frmGraph1
                 g.FillRectangle(brushBlue, 40 + (j - 1) * 40, 180 - (f(j) - min) * y, 20, (f(j) - min) * y)
             End If
             '実数配置
-            g.DrawString(gana_f(j).ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 40 + (j - 1) * 40, 190)
+            g.DrawString(gana_f(j).ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 40 + (j - 1) * 40, 190)
         Next j
         '数値表示
         For j = 1 To 7
@@ -270,14 +270,14 @@ Partial Public Class frmGraph1
         y_w = 120 / sa
         yy_w = max_w - min_w
 
-        g.DrawString("風別平均スコア".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 5, 5)
+        g.DrawString("風別平均スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 5, 5)
         '縦軸目盛り線
         For j = 0 To yy_w Step 20
             g.DrawLine(penWhite, 30, 180 - j * y_w, 320, 180 - j * y_w)
             If (min_w + j) < 100 Then
-                g.DrawString(CStr(min_w + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 5, 170 - j * y_w)
+                g.DrawString(CStr(min_w + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 5, 170 - j * y_w)
             Else
-                g.DrawString(CStr(min_w + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 0, 170 - j * y_w)
+                g.DrawString(CStr(min_w + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 0, 170 - j * y_w)
             End If
         Next j
 
@@ -290,7 +290,7 @@ Partial Public Class frmGraph1
                 g.FillRectangle(brushBlue, 40 + (j - 1) * 40, 180 - wpoint(j), 20, wpoint(j))
             End If
             '実数配置
-            g.DrawString(gana_w(j).ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 40 + (j - 1) * 40, 190)
+            g.DrawString(gana_w(j).ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 40 + (j - 1) * 40, 190)
         Next j
 
         If w(1) = 0 Then
@@ -402,16 +402,16 @@ Partial Public Class frmGraph1
         yy = -min_h * y_h
 
         '縦軸目盛り線
-        g.DrawString("各ホール別平均スコア".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 5, 5)
+        g.DrawString("各ホール別平均スコア".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 5, 5)
 
         For j = 0 To sa Step 1
             ' One dotted grid line per stroke; labels that are negative or two digits start 3 px
             ' further left.
             g.DrawLine(penBlack, 30, 150 - j * y_h, 680, 150 - j * y_h)
             If (min_h + j) < 0 Or (min_h + j) > 9 Then
-                g.DrawString(CStr(min_h + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 12, 143 - j * y_h)
+                g.DrawString(CStr(min_h + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 12, 143 - j * y_h)
             Else
-                g.DrawString(CStr(min_h + j.ToString), New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 15, 143 - j * y_h)
+                g.DrawString(CStr(min_h + j.ToString), New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 15, 143 - j * y_h)
             End If
         Next j
 
@@ -423,14 +423,14 @@ Partial Public Class frmGraph1
             ' Bars step 35 px from x 55; single-digit hole numbers are shifted 3 px to sit
             ' centred.
             If j > 9 Then       '10番から
-                g.DrawString(j.ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 20 + j * 35, 160)
+                g.DrawString(j.ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 20 + j * 35, 160)
             Else
-                g.DrawString(j.ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 20 + j * 35 + 3, 160)
+                g.DrawString(j.ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 20 + j * 35 + 3, 160)
             End If
         Next j
-        g.DrawString("出だしホール".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 55, 175)
-        g.DrawString("折り返しホール".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 370, 175)
-        g.DrawString("上がりホール".ToString, New System.Drawing.Font("MS UI Githic", 9), System.Drawing.Brushes.Black, 620, 175)
+        g.DrawString("出だしホール".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 55, 175)
+        g.DrawString("折り返しホール".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 370, 175)
+        g.DrawString("上がりホール".ToString, New System.Drawing.Font("MS UI Gothic", 9), System.Drawing.Brushes.Black, 620, 175)
 
         '累計棒グラフ
         For j = 1 To 18

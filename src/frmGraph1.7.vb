@@ -100,7 +100,7 @@ Partial Public Class frmGraph1
         Point = CType(120 / (kk - jj), Single)
         w = kk - jj
 
-        g.DrawString("過去ラウンド数別平均スコア".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(5), CSng(5))
+        g.DrawString("過去ラウンド数別平均スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(5), CSng(5))
 
         ' This draws a grid line every 20 strokes above 60 at y = 180 - i*Point. With Point = 3,
         ' lines fall at 60, 80 and 100 (y 180, 120 and 60).
@@ -112,13 +112,13 @@ Partial Public Class frmGraph1
                 xOfs = 0
             End If
             ' The label is jj + i strokes and is drawn 10 px above its line.
-            g.DrawString(CStr(jj + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(0 + xOfs, Single), CType(170 - i * Point, Single))
+            g.DrawString(CStr(jj + CDbl(i.ToString)), New Font("MS UI Gothic", 9), Brushes.Black, CType(0 + xOfs, Single), CType(170 - i * Point, Single))
         Next
 
-        g.DrawString("全体".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(50), CSng(190))
-        g.DrawString("直近5".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(115), CSng(190))
-        g.DrawString("直近10".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(185), CSng(190))
-        g.DrawString("直近20".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(257), CSng(190))
+        g.DrawString("全体".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(50), CSng(190))
+        g.DrawString("直近5".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(115), CSng(190))
+        g.DrawString("直近10".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(185), CSng(190))
+        g.DrawString("直近20".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(257), CSng(190))
 
         '描画部分
         '####################################################################
@@ -227,22 +227,22 @@ Partial Public Class frmGraph1
             Point = CType(120 / (jj2 - kk), Single)
             w = jj2 - kk
 
-            g.DrawString("過去5ラウンド毎平均スコア".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(5), CSng(5))
+            g.DrawString("過去5ラウンド毎平均スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(5), CSng(5))
 
             For i = 0 To w Step 20
                 g.DrawLine(pen1, CType(30, Single), CType(180 - i * Point, Single), CType(320, Single), CType(180 - i * Point, Single))
                 If kk + i < 100 Then
-                    g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
+                    g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Gothic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
                 Else
-                    g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
+                    g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Gothic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
                 End If
             Next
 
-            g.DrawString("前1～5".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(40), CSng(180))
-            g.DrawString("前6～10".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(95), CSng(190))
-            g.DrawString("前11～15".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(150), CSng(180))
-            g.DrawString("前16～20".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(205), CSng(190))
-            g.DrawString("前21～25".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(260), CSng(180))
+            g.DrawString("前1～5".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(40), CSng(180))
+            g.DrawString("前6～10".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(95), CSng(190))
+            g.DrawString("前11～15".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(150), CSng(180))
+            g.DrawString("前16～20".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(205), CSng(190))
+            g.DrawString("前21～25".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(260), CSng(180))
 
             '描画部分
             '####################################################################
@@ -299,8 +299,8 @@ Partial Public Class frmGraph1
             End If
             '********************************************************************
         Else
-            g.DrawString("5ラウンド以上記入されてから".ToString(), New Font("MS UI Githic", 12), Brushes.Black, CSng(10), CSng(60))
-            g.DrawString("　　　　表示されます。".ToString(), New Font("MS UI Githic", 12), Brushes.Black, CSng(10), CSng(70))
+            g.DrawString("5ラウンド以上記入されてから".ToString(), New Font("MS UI Gothic", 12), Brushes.Black, CSng(10), CSng(60))
+            g.DrawString("　　　　表示されます。".ToString(), New Font("MS UI Gothic", 12), Brushes.Black, CSng(10), CSng(70))
         End If
 
         ' This disposes only the Graphics; the bitmap stays as the picture box image.
@@ -360,22 +360,22 @@ Partial Public Class frmGraph1
         Point = CType(120 / (jj3 - kk), Single)
         w = jj3 - kk
 
-        g.DrawString("月別平均スコア".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CSng(5), CSng(5))
+        g.DrawString("月別平均スコア".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CSng(5), CSng(5))
 
         For i = 0 To w Step 20
             ' The grid lines here run to x = 680 so they span all twelve month bars.
             g.DrawLine(pen1, CType(30, Single), CType(180 - i * Point, Single), CType(680, Single), CType(180 - i * Point, Single))
             If 60 + i < 100 Then
-                g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
+                g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Gothic", 9), Brushes.Black, CType(5, Single), CType(170 - i * Point, Single))
             Else
-                g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Githic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
+                g.DrawString(CStr(kk + CDbl(i.ToString)), New Font("MS UI Gothic", 9), Brushes.Black, CType(0, Single), CType(170 - i * Point, Single))
             End If
         Next
 
         For i = 1 To 12
 
             ' Month i's bar and label sit at x = 20 + 50i, which is 70 to 620.
-            g.DrawString(i & "月".ToString(), New Font("MS UI Githic", 9), Brushes.Black, CType(20 + i * 50, Single), CSng(185))
+            g.DrawString(i & "月".ToString(), New Font("MS UI Gothic", 9), Brushes.Black, CType(20 + i * 50, Single), CSng(185))
 
             '描画部分
             '####################################################################
