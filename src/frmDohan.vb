@@ -19,8 +19,8 @@ Public Class frmDohan
             txtName.Text = dData(1, 4)
             ListName()
             ListRound()
-            ' Selecting the first name raises SelectedIndexChanged, which rebuilds the grid and
-            ' fills dohan_No. ListRound fills it as well.
+            ' Selecting the first name raises SelectedIndexChanged, which shows that name and calls
+            ' ListRound again to rebuild the grid and dohan_No.
             lbDohan.SelectedIndex = 0
         End If
 
@@ -33,29 +33,10 @@ Public Class frmDohan
 
     Private Sub lbDohan_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbDohan.SelectedIndexChanged
 
-        Dim K As Integer
         Dim H As Integer = lbDohan.SelectedIndex
-        Dim I As Integer
 
         txtName.Text = Dohan_mei(H + 1)
-        dgvGohan.Rows.Clear()
-
-        For Juni As Integer = 1 To dohanct
-            If Dohan_mei(H + 1) = dData(Juni, 4) Then
-                K = K + 1
-                dohan_No(K) = dData(Juni, 1)
-                I = dgvGohan.Rows.Add
-                dgvGohan(0, I).Value = dData(Juni, 2)
-                dgvGohan(1, I).Value = dData(Juni, 3)
-                dgvGohan(2, I).Value = dData(Juni, 4)
-                dgvGohan(3, I).Value = dData(Juni, 5)
-                dgvGohan(4, I).Value = dData(Juni, 6)
-                dgvGohan(5, I).Value = dData(Juni, 7)
-                dgvGohan(6, I).Value = dData(Juni, 8)
-            End If
-        Next
-
-        dohan_No(0) = K
+        ListRound()
 
     End Sub
 
