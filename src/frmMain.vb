@@ -459,18 +459,17 @@ Public Class frmMain
                 allscore = 0
                 allput = 0
 
+                ' The old rows are removed whether or not the file held rounds.
+                DataGridView1.Rows.Clear()
                 'コースデータがある場合、表示
                 If playct <> 0 Then
                     For i1 = 1 To 4
-                        ' The rates are cleared and the old rows removed before the display
-                        ' routines run, the same as on load.
+                        ' The rates are cleared before the display routines run, the same as on
+                        ' load.
                         allRitu(i1) = 0
                     Next
-                    DataGridView1.Rows.Clear()
                     MainHyoji()
                     totalHyoji()
-                Else
-                    DataGridView1.Rows.Clear()
                 End If
 
                 reader.Close()
