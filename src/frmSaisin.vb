@@ -187,7 +187,7 @@ Public Class frmSaisin
 
         ' Rounds up to the next ten: 94 gives 100 and 90 stays 90, so the top line sits at or
         ' above the highest point.
-        minus = CDbl(Math.Ceiling(minus / 10))
+        minus = Math.Ceiling(minus / 10)
 
         minus = minus * 10
 
