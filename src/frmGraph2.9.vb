@@ -396,7 +396,7 @@ Partial Public Class frmGraph2
 
             ' Over-kijun charts: the zero line is at y = 100, with bars above it for strokes over
             ' kijun and below it for strokes under. This max is local to the Else block and starts
-            ' at 0, so the scale is the largest positive difference, or 0 when none is positive.
+            ' at 0, so the scale is the largest positive difference, or 1 when none is positive.
             Dim max As Integer
             For mx = 1 To 9
 
@@ -407,6 +407,7 @@ Partial Public Class frmGraph2
             Next
             ' max / 10 * 10 converts back to the same Integer, so 3 stays 3.
             max = max / 10 * 10
+            If max < 1 Then max = 1
             pn最高打数 = max
 
             Dim mxi As Integer

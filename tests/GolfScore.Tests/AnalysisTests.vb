@@ -91,6 +91,18 @@ Public Class AnalysisTests
     End Sub
 
     <Fact>
+    Public Sub ParBasisWithNoFrontHoleOverParDrawsBothNines()
+        Kidou("basic")
+        For h As Integer = 1 To 9
+            ppData(2, h, 3) = ccData(4, h, 3)
+        Next
+        pkOp = 1
+        Dim g = Course("テスト高原GC")
+        Assert.Equal("0", g.sint1.Text)
+        Assert.Equal("7", g.sint2.Text)
+    End Sub
+
+    <Fact>
     Public Sub ChoosingAnotherCourseShowsIt()
         Kidou("basic")
         Course("サンプルCC")
