@@ -279,31 +279,43 @@ Partial Public Class frmHensyu
         'ｲｰｸﾞﾙ
         If ea1 <> 0 Then
             eglP.Text = Format((ea1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+        Else
+            eglP.Text = ""
         End If
 
         'ﾊﾞｰﾃﾞｨｰ
         If ba1 <> 0 Then
             barP.Text = Format(ba1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1), "##0.0%")
+        Else
+            barP.Text = ""
         End If
         '　パー
 
         If pa1 <> 0 Then
             parP.Text = Format(pa1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1), "##0.0%")
+        Else
+            parP.Text = ""
         End If
         'ボギー
         If bo1 <> 0 Then
             bogP.Text = Format(bo1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1), "##0.0%")
+        Else
+            bogP.Text = ""
         End If
         'ﾀﾞﾌﾞﾙﾎﾞギー
 
         If wb1 <> 0 Then
             wbgP.Text = Format(wb1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1), "##0.0%")
+        Else
+            wbgP.Text = ""
         End If
         'その他
         If (tb1 + ij1) <> 0 Then
             ' The VB / operator gives a Double even between two Short values, so the CShort
             ' conversions do not truncate the rate to a whole number.
             tboP.Text = Format(CShort(tb1 + ij1) / (CShort(ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+        Else
+            tboP.Text = ""
         End If
     End Sub
     ''' <summary>

@@ -331,24 +331,36 @@ Partial Public Class frmTuika
 		
 		' All percentages share one denominator, the sum of the seven counts. Example with counts
 		' 0, 2, 9, 5, 1, 0, 1 (total 18): par shows 9/18 = "50.0%". A category whose count is zero
-		' is skipped and keeps its earlier text.
+		' shows no percentage, as before any score is entered.
 		If ea1 <> 0 Then
 			eglP.Text = Format((ea1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			eglP.Text = ""
 		End If
 		If ba1 <> 0 Then
 			barP.Text = Format((ba1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			barP.Text = ""
 		End If
 		If pa1 <> 0 Then
 			parP.Text = Format((pa1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			parP.Text = ""
 		End If
 		If bo1 <> 0 Then
 			bogP.Text = Format((bo1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			bogP.Text = ""
 		End If
 		If wb1 <> 0 Then
 			wbgP.Text = Format((wb1 / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			wbgP.Text = ""
 		End If
 		If (tb1 + ij1) <> 0 Then
 			tboP.Text = Format(((tb1 + ij1) / (ea1 + ba1 + pa1 + bo1 + wb1 + tb1 + ij1)), "##0.0%")
+		Else
+			tboP.Text = ""
 		End If
 		
 	End Sub

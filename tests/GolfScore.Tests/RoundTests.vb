@@ -115,6 +115,29 @@ Public Class RoundTests
     End Sub
 
     <Fact>
+    Public Sub AScoreTakenBackFromBirdieToParClearsTheBirdieShare()
+        Data("basic")
+        F.frmMain.Show()
+        F.frmMain.tsbToroku.PerformClick()
+        F.frmTuika.cboClub.SelectedIndex = 0
+        F.frmTuika.cboTee.SelectedIndex = 0
+        F.frmTuika.cboGreen.SelectedIndex = 0
+        F.frmTuika.course1.SelectedIndex = 0
+        Erabu(1)
+        F.frmMain.tsbEdit.PerformClick()
+        For Each fm As Form In {F.frmTuika, F.frmHensyu}
+            Dim sco = fm.Controls.Find("sco1", True)(0)
+            Dim par = fm.Controls.Find("par1", True)(0).Text
+            sco.Text = CStr(Val(par) - 1)
+            KeyUp(sco)
+            Assert.NotEqual("", fm.Controls.Find("barP", True)(0).Text)
+            sco.Text = par
+            KeyUp(sco)
+            Assert.Equal("", fm.Controls.Find("barP", True)(0).Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DeletingARoundRefreshesTheSummaryAndCanBeSaved()
         Data("basic")
         F.frmMain.Show()
