@@ -519,7 +519,7 @@ Partial Public Class frmHensyu
         End If
     End Sub
 
-    Private Sub sco10_Keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles sco19.KeyUp, sco18.KeyUp, sco17.KeyUp, sco16.KeyUp, sco15.KeyUp, sco14.KeyUp, sco13.KeyUp, sco12.KeyUp, sco11.KeyUp, sco10.KeyUp
+    Private Sub sco10_Keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles sco18.KeyUp, sco17.KeyUp, sco16.KeyUp, sco15.KeyUp, sco14.KeyUp, sco13.KeyUp, sco12.KeyUp, sco11.KeyUp, sco10.KeyUp
 
 
         patturn()

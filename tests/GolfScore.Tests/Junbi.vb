@@ -121,8 +121,8 @@ Module Junbi
     End Sub
 
     ''' <summary>Raises a control's KeyUp as a key released in it would.</summary>
-    Public Sub KeyUp(ByVal c As Control)
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.D1)})
+    Public Sub KeyUp(ByVal c As Control, Optional ByVal key As Keys = Keys.D1)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
     End Sub
 
     ''' <summary>Queues the press of a file dialog's Save or Open button, for the file name preset.</summary>

@@ -115,6 +115,19 @@ Public Class RoundTests
     End Sub
 
     <Fact>
+    Public Sub EnterInTheExtraNinesFirstScoreMovesOneField()
+        Data("basic")
+        F.frmMain.Show()
+        Erabu(3)
+        F.frmMain.tsbEdit.PerformClick()
+        Dim h = F.frmHensyu
+        h.TabControl1.SelectedTab = h.TabPage2
+        h.ActiveControl = h.sco19
+        KeyUp(h.sco19, Keys.Enter)
+        Assert.Same(h.sco20, h.ActiveControl)
+    End Sub
+
+    <Fact>
     Public Sub AScoreTakenBackFromBirdieToParClearsTheBirdieShare()
         Data("basic")
         F.frmMain.Show()
