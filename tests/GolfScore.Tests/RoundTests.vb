@@ -3,16 +3,22 @@ Public Class RoundTests
 
     Private Shared ReadOnly Scores As Object() = {5, 4, 4, 5, 5, 4, 3, 5, 4, 4, 5, 3, 4, 5, 4, 3, 5, 4}
 
-    Private Sub Tuika(ByVal ob As Boolean, Optional ByVal hi As Date = #7/7/2024#)
+    ''' <summary>Opens the add window on the basic data with サンプルCC OUT as the first nine.</summary>
+    Private Function TuikaGamen() As frmTuika
         Data("basic")
         F.frmMain.Show()
         F.frmMain.tsbToroku.PerformClick()
         Dim t = F.frmTuika
-        t.p_day.Value = hi
         t.cboClub.SelectedIndex = 0
         t.cboTee.SelectedIndex = 0
         t.cboGreen.SelectedIndex = 0
         t.course1.SelectedIndex = 0
+        Return t
+    End Function
+
+    Private Sub Tuika(ByVal ob As Boolean, Optional ByVal hi As Date = #7/7/2024#)
+        Dim t = TuikaGamen()
+        t.p_day.Value = hi
         t.course2.SelectedIndex = 1
         Kakikomu(t, "sco", Scores)
         Kakikomu(t, "put", 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 1)
@@ -129,16 +135,10 @@ Public Class RoundTests
 
     <Fact>
     Public Sub AScoreTakenBackFromBirdieToParClearsTheBirdieShare()
-        Data("basic")
-        F.frmMain.Show()
-        F.frmMain.tsbToroku.PerformClick()
-        F.frmTuika.cboClub.SelectedIndex = 0
-        F.frmTuika.cboTee.SelectedIndex = 0
-        F.frmTuika.cboGreen.SelectedIndex = 0
-        F.frmTuika.course1.SelectedIndex = 0
+        Dim t = TuikaGamen()
         Erabu(1)
         F.frmMain.tsbEdit.PerformClick()
-        For Each fm As Form In {F.frmTuika, F.frmHensyu}
+        For Each fm As Form In {t, F.frmHensyu}
             Dim sco = fm.Controls.Find("sco1", True)(0)
             Dim par = fm.Controls.Find("par1", True)(0).Text
             sco.Text = CStr(Val(par) - 1)
